@@ -1,0 +1,53 @@
+Partial Class frmMain
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents ServerInfoDataSet As Switchex.ServerInfoDataSet
+    Friend WithEvents ServerInfoBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents ServerInfoTableAdapter As Switchex.ServerInfoDataSetTableAdapters.ServerInfoTableAdapter
+    Friend WithEvents mnuHelpWebsites As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents WoWProfessionsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents FreeWarcraftGuidesToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents GotWarcraftToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents WoWWikiToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ThottbotToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents AllakhazamToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents OnlineMultiplayerToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SearchToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents VisitTheWebsiteToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents VisitTheWebsiteToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SearchToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents VisitTheWebsiteToolStripMenuItem2 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents VisitTheWebsiteToolStripMenuItem4 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SearchToolStripMenuItem3 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents VisitTheWebsiteToolStripMenuItem5 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents VisitTheWebsiteToolStripMenuItem6 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SearchToolStripMenuItem4 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents VisitTheWebsiteToolStripMenuItem7 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ServerInfoBindingSource1 As System.Windows.Forms.BindingSource
+    Friend WithEvents hlpSep3 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents CheckForUpdatesToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents VisitTheSourceForgeProjectToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents RefreshServerListToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents OptionsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents fleSep4 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents RestoreServerListToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents VisitTheWebsiteToolStripMenuItem3 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents BackupCurrentServerListToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents BackupCurrentRealmlistwtfToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem2 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents cxtDgvServer As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents cxtRatings As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents cxtNotes As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents cxtPaths As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents cxtWebsites As System.Windows.Forms.ToolStripMenuItem
+    Public WithEvents cmdEditServer As System.Windows.Forms.Button
+    Public WithEvents cmdOpenWebsite As System.Windows.Forms.Button
+    Public WithEvents dgvServer As System.Windows.Forms.DataGridView
+    Friend WithEvents mnuFile As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuServerLists As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuHelp As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MainMenu1 As System.Windows.Forms.MenuStrip
+    Friend WithEvents cxtMainMenu As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents cxtServerLists As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents cxtHelpWebsites As System.Windows.Forms.ToolStripMenuItem
+End Class

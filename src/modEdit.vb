@@ -1,0 +1,147 @@
+#Region "Imports"
+Imports Switchex.modServer
+#End Region
+
+Module modEdit
+
+#Region "Server Editing Code"
+
+    ''' <summary>
+    ''' Saves an edit of the selected server. Old values are read from the selected grid row and new
+    ''' ones from frmEditServer's text boxes.
+    ''' </summary>
+    Sub sEdit_dgvServer()
+        Dim ADODataConnection As ADODB.Connection
+        Dim intDatagridRow As Integer
+        Dim ADORecordset As ADODB.Recordset
+        Dim ADODataConnect As String
+        Dim strOriginalName, strOriginalIP As String
+
+        ' intDatagridRow is never assigned, so it is 0 and this reads the first selected row.
+        strOriginalName = frmMain.dgvServer.SelectedRows(intDatagridRow).Cells(0).Value
+        strOriginalIP = frmMain.dgvServer.SelectedRows(intDatagridRow).Cells(1).Value
+        Dim strOriginalWebsite As String = frmMain.dgvServer.SelectedRows(intDatagridRow).Cells(2).Value
+        Dim strOriginalRating As String = frmMain.dgvServer.SelectedRows(intDatagridRow).Cells(3).Value
+        ADODataConnect = _
+            "Provider=Microsoft.Jet.OLEDB.4.0;" & _
+            "Data Source=" & Application.StartupPath & "\WoWServer.mdb;" & _
+            "Persist Security Info=False"
+
+        ADODataConnection = New ADODB.Connection
+        With ADODataConnection
+            .ConnectionString = ADODataConnect
+            .Open()
+        End With
+
+        ADORecordset = New ADODB.Recordset
+        ADORecordset.ActiveConnection = ADODataConnection
+
+        With ADORecordset
+            .CursorLocation = 3
+            .CursorType = 2
+            .LockType = 3
+        End With
+
+        ' The delete must run before the add. Both match on ServerName, so adding first and then
+        ' deleting would also remove the new row whenever the name was not changed.
+        Call sDelete()
+        Call sAdd()
+
+        ADORecordset = Nothing
+    End Sub
+#End Region
+
+#Region "Server Deleting Code"
+    Private Sub sDelete()
+        '###############################################################################
+        'This routine removes a record from the datatable and ADO recordset.
+        '###############################################################################
+
+        Dim intDatagridRow As Integer
+        ' Selecting the current row makes SelectedRows(0) the row that has focus, even if nothing
+        ' was selected by the user.
+        frmMain.dgvServer.CurrentRow.Selected = True
+        Dim strOriginalName As String = frmMain.dgvServer.SelectedRows(intDatagridRow).Cells(0).Value
+
+        Dim ADODataConnection As ADODB.Connection
+        Dim ADODataConnect As String
+
+        ADODataConnect = _
+            "Provider=Microsoft.Jet.OLEDB.4.0;" & _
+            "Data Source=" & Application.StartupPath & "\WoWServer.mdb;" & _
+            "Persist Security Info=False"
+
+        ADODataConnection = New ADODB.Connection
+        With ADODataConnection
+            .ConnectionString = ADODataConnect
+            .Open()
+        End With
+
+        'The line below contains the SQL statement which will do the database update
+        Dim ADODatabaseUpdateSQLDelete As String
+        ADODatabaseUpdateSQLDelete = ""
+        ADODatabaseUpdateSQLDelete = ADODatabaseUpdateSQLDelete & "DELETE * "
+        ADODatabaseUpdateSQLDelete = ADODatabaseUpdateSQLDelete & "FROM ServerInfo "
+
+        'This is the search criteria as held in the datagrid.
+        'The current row is used to find the first cell (containing the server name) and search for this value.
+        'This value is then matched within the table and deleted accordingly.
+        ADODatabaseUpdateSQLDelete = ADODatabaseUpdateSQLDelete & "WHERE ServerName = '" & Replace(strOriginalName, "'", "''") & "'"
+
+        ' Every row whose ServerName matches is deleted, so duplicate names all go at once.
+        ' Doubling each quote keeps a name with an apostrophe a valid literal, e.g. Bob's becomes
+        ' 'Bob''s'.
+        ADODataConnection.Execute(ADODatabaseUpdateSQLDelete)
+
+        ADODataConnection.Close()
+
+    End Sub
+#End Region
+
+#Region "Server Adding Code"
+    Private Sub sAdd()
+        Dim ADODataConnection As ADODB.Connection
+        Dim ADORecord As ADODB.Record = New ADODB.Record
+        Dim ADODataConnect As String
+
+        Dim strName = frmEditServer.txtName.Text
+        Dim strIP = frmEditServer.txtIP.Text
+        Dim strWebsite = frmEditServer.txtWebsite.Text
+        Dim strRating = frmEditServer.txtRating.Text
+
+        ADODataConnect = _
+            "Provider=Microsoft.Jet.OLEDB.4.0;" & _
+            "Data Source=" & Application.StartupPath & "\WoWServer.mdb;" & _
+            "Persist Security Info=False"
+
+        ADODataConnection = New ADODB.Connection
+        With ADODataConnection
+            .ConnectionString = ADODataConnect
+            .Open()
+        End With
+
+        strName = frmEditServer.txtName.Text
+        strIP = frmEditServer.txtIP.Text
+        strWebsite = frmEditServer.txtWebsite.Text
+        strRating = frmEditServer.txtRating.Text
+
+        'The line below contains the SQL statement which will do the database update
+        Dim ADODatabaseUpdateSQLADD As String
+        ADODatabaseUpdateSQLADD = ""
+        ADODatabaseUpdateSQLADD = ADODatabaseUpdateSQLADD & "INSERT INTO ServerInfo (ServerName, ServerPath, ServerWebsite, ServerRating) "
+        ' Each value has its quotes doubled, as in the delete. Patch and notes are not set here,
+        ' so an edited row loses any values it had in those columns.
+        ADODatabaseUpdateSQLADD = ADODatabaseUpdateSQLADD & "VALUES ('" & Replace(strName, "'", "''") & "', '" & Replace(strIP, "'", "''") & "' , '" & Replace(strWebsite, "'", "''") & "', '" & Replace(strRating, "'", "''") & "')"
+
+        ADODataConnection.Execute(ADODatabaseUpdateSQLADD)
+
+        ADODataConnection.Close()
+        ADODataConnection = Nothing
+
+        ' sRefresh reloads the grid from the table so the edited row shows up.
+        sRefresh()
+    End Sub
+#End Region
+
+
+End Module
