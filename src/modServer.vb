@@ -32,15 +32,16 @@ Module modServer
         frmMain.dgvServer.Columns(4).ReadOnly = True
         frmMain.dgvServer.Columns(5).ReadOnly = True
 
+        ' The dataset needs to be refreshed each time, and before it is sorted: Mono's grid sorts the
+        ' rows it holds, so a sort made before the fill is lost.
+        'Table refresh.
+        frmMain.ServerInfoTableAdapter.Fill(frmMain.ServerInfoDataSet.ServerInfo)
+
         If intOrder = 1 Then
             frmMain.dgvServer.Sort(frmMain.dgvServer.Columns(intColumn), ComponentModel.ListSortDirection.Ascending)
         ElseIf intOrder = 2 Then
             frmMain.dgvServer.Sort(frmMain.dgvServer.Columns(intColumn), ComponentModel.ListSortDirection.Descending)
         End If
-
-        ' The dataset needs to be refreshed each time.
-        'Table refresh.
-        frmMain.ServerInfoTableAdapter.Fill(frmMain.ServerInfoDataSet.ServerInfo)
     End Sub
 
     '############################################################################################################

@@ -5,9 +5,9 @@
  Global.System.ComponentModel.DesignerCategoryAttribute("code"),  _
  Global.System.ComponentModel.ToolboxItem(true),  _
  Global.System.Xml.Serialization.XmlSchemaProviderAttribute("GetTypedDataSetSchema"),  _
- Global.System.Xml.Serialization.XmlRootAttribute("WoWServerDataSet1"),  _
+ Global.System.Xml.Serialization.XmlRootAttribute("ServerInfoDataSet"),  _
  Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.DataSet")>  _
-Partial Public Class WoWServerDataSet1
+Partial Public Class ServerInfoDataSet
     Inherits Global.System.Data.DataSet
     
     Private tableServerInfo As ServerInfoDataTable
@@ -113,7 +113,7 @@ Partial Public Class WoWServerDataSet1
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
      Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
     Public Overrides Function Clone() As Global.System.Data.DataSet
-        Dim cln As WoWServerDataSet1 = CType(MyBase.Clone,WoWServerDataSet1)
+        Dim cln As ServerInfoDataSet = CType(MyBase.Clone,ServerInfoDataSet)
         cln.InitVars
         cln.SchemaSerializationMode = Me.SchemaSerializationMode
         Return cln
@@ -184,9 +184,9 @@ Partial Public Class WoWServerDataSet1
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
      Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
     Private Sub InitClass()
-        Me.DataSetName = "WoWServerDataSet1"
+        Me.DataSetName = "ServerInfoDataSet"
         Me.Prefix = ""
-        Me.Namespace = "http://tempuri.org/WoWServerDataSet1.xsd"
+        Me.Namespace = "http://tempuri.org/ServerInfoDataSet.xsd"
         Me.EnforceConstraints = true
         Me.SchemaSerializationMode = Global.System.Data.SchemaSerializationMode.IncludeSchema
         Me.tableServerInfo = New ServerInfoDataTable()
@@ -210,7 +210,7 @@ Partial Public Class WoWServerDataSet1
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
      Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
     Public Shared Function GetTypedDataSetSchema(ByVal xs As Global.System.Xml.Schema.XmlSchemaSet) As Global.System.Xml.Schema.XmlSchemaComplexType
-        Dim ds As WoWServerDataSet1 = New WoWServerDataSet1()
+        Dim ds As ServerInfoDataSet = New ServerInfoDataSet()
         Dim type As Global.System.Xml.Schema.XmlSchemaComplexType = New Global.System.Xml.Schema.XmlSchemaComplexType()
         Dim sequence As Global.System.Xml.Schema.XmlSchemaSequence = New Global.System.Xml.Schema.XmlSchemaSequence()
         Dim any As Global.System.Xml.Schema.XmlSchemaAny = New Global.System.Xml.Schema.XmlSchemaAny()
@@ -275,6 +275,10 @@ Partial Public Class WoWServerDataSet1
         Private columnServerWebsite As Global.System.Data.DataColumn
         
         Private columnServerRating As Global.System.Data.DataColumn
+        
+        Private columnServerPatch As Global.System.Data.DataColumn
+        
+        Private columnServerNotes As Global.System.Data.DataColumn
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
@@ -409,6 +413,8 @@ Partial Public Class WoWServerDataSet1
             Me.columnServerPath = MyBase.Columns("ServerPath")
             Me.columnServerWebsite = MyBase.Columns("ServerWebsite")
             Me.columnServerRating = MyBase.Columns("ServerRating")
+            Me.columnServerPatch = MyBase.Columns("ServerPatch")
+            Me.columnServerNotes = MyBase.Columns("ServerNotes")
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -422,6 +428,10 @@ Partial Public Class WoWServerDataSet1
             MyBase.Columns.Add(Me.columnServerWebsite)
             Me.columnServerRating = New Global.System.Data.DataColumn("ServerRating", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnServerRating)
+            Me.columnServerPatch = New Global.System.Data.DataColumn("ServerPatch", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnServerPatch)
+            Me.columnServerNotes = New Global.System.Data.DataColumn("ServerNotes", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnServerNotes)
             Me.columnServerName.MaxLength = 250
             Me.columnServerPath.MaxLength = 536870910
             Me.columnServerWebsite.MaxLength = 50
@@ -493,7 +503,7 @@ Partial Public Class WoWServerDataSet1
         Public Shared Function GetTypedTableSchema(ByVal xs As Global.System.Xml.Schema.XmlSchemaSet) As Global.System.Xml.Schema.XmlSchemaComplexType
             Dim type As Global.System.Xml.Schema.XmlSchemaComplexType = New Global.System.Xml.Schema.XmlSchemaComplexType()
             Dim sequence As Global.System.Xml.Schema.XmlSchemaSequence = New Global.System.Xml.Schema.XmlSchemaSequence()
-            Dim ds As WoWServerDataSet1 = New WoWServerDataSet1()
+            Dim ds As ServerInfoDataSet = New ServerInfoDataSet()
             Dim any1 As Global.System.Xml.Schema.XmlSchemaAny = New Global.System.Xml.Schema.XmlSchemaAny()
             any1.Namespace = "http://www.w3.org/2001/XMLSchema"
             any1.MinOccurs = New Decimal(0)
@@ -715,3 +725,44 @@ Partial Public Class WoWServerDataSet1
         End Property
     End Class
 End Class
+
+Namespace ServerInfoDataSetTableAdapters
+
+    '''<summary>
+    '''Fills the ServerInfo table from WoWServer.mdb through ADO, as the modules read their tables.
+    '''</summary>
+    Partial Public Class ServerInfoTableAdapter
+        Inherits Global.System.ComponentModel.Component
+
+        Public Property ClearBeforeFill As Boolean
+
+        '''<summary>
+        '''Returns the number of rows read.
+        '''</summary>
+        Public Overridable Function Fill(ByVal dataTable As ServerInfoDataSet.ServerInfoDataTable) As Integer
+            Dim connectionString As String = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & Application.StartupPath & "\WoWServer.mdb;Persist Security Info=False"
+
+            Dim Cnx1 As New ADODB.Connection
+            Cnx1.ConnectionString = connectionString
+            Cnx1.Open()
+
+            Dim Rst1 As New ADODB.Recordset
+            Rst1.ActiveConnection = Cnx1
+            Rst1.Open("SELECT ServerName, ServerPath, ServerWebsite, ServerRating, ServerPatch, ServerNotes FROM ServerInfo")
+
+            If ClearBeforeFill Then
+                dataTable.Clear()
+            End If
+            Dim count As Integer = 0
+            Do Until Rst1.EOF
+                dataTable.Rows.Add(Rst1.Fields("ServerName").Value, Rst1.Fields("ServerPath").Value, Rst1.Fields("ServerWebsite").Value,
+                                   Rst1.Fields("ServerRating").Value, Rst1.Fields("ServerPatch").Value, Rst1.Fields("ServerNotes").Value)
+                count += 1
+                Rst1.MoveNext()
+            Loop
+
+            Cnx1.Close()
+            Return count
+        End Function
+    End Class
+End Namespace
