@@ -95,9 +95,9 @@ Partial Friend Class frmMain
         Rst1 = Nothing
 
 errHandler:
-        ' Runtime error 53 is "File not found". It means the stored realmlist path no longer
-        ' points to a file.
-        If (Err.Number = 53) Then
+        ' Runtime error 53 is "File not found", and a missing folder raises
+        ' DirectoryNotFoundException. Either means the stored realmlist path no longer points to a file.
+        If (Err.Number = 53) Or (TypeOf Err.GetException() Is System.IO.DirectoryNotFoundException) Then
             frmOptions.cdgPathOpen.Filter = "WTF File (*.wtf)|*.wtf|All Files (*.*)|*.*"
             frmOptions.cdgPathOpen.Title = "Realmlist Path"
             frmOptions.cdgPathOpen.ShowDialog()

@@ -30,13 +30,13 @@ Module Harness
             Reset()
             Try
                 test.Invoke(Nothing, Nothing)
-                Check(unanswered Is Nothing, "a dialog nobody expected: " & unanswered)
+                Check(unanswered Is Nothing, "dialog: " & unanswered)
                 Check(answers.Count = 0, answers.Count & " expected dialog(s) never shown")
                 passed += 1
                 Console.WriteLine("PASS " & test.DeclaringType.Name & "." & test.Name)
             Catch ex As Exception
                 failed += 1
-                Console.WriteLine("FAIL " & test.DeclaringType.Name & "." & test.Name & ": " & If(ex.InnerException, ex).ToString())
+                Console.WriteLine("FAIL " & test.DeclaringType.Name & "." & test.Name & ": " & If(ex.InnerException, ex).ToString() & If(unanswered Is Nothing, "", vbLf & "  dialog: " & unanswered))
             End Try
         Next
         server.Kill()
@@ -97,8 +97,14 @@ Module Harness
         If answers.Count > 0 Then
             Dim target = shown.LastOrDefault(answers.Peek().Key)
             If target IsNot Nothing Then
-                answers.Dequeue().Value.Invoke(target)
                 waitingSince = Date.MaxValue
+                Try
+                    answers.Dequeue().Value.Invoke(target)
+                Catch ex As Exception
+                    ' A failed answer fails the test; the dialog is closed so that the test goes on.
+                    unanswered = If(unanswered, "'" & Message(target) & "' answered with: " & ex.Message)
+                    target.DialogResult = DialogResult.Cancel
+                End Try
                 Return
             End If
         End If
@@ -109,7 +115,7 @@ Module Harness
         ElseIf waitingSince = Date.MaxValue Then
             waitingSince = Now
         ElseIf (Now - waitingSince).TotalSeconds > 10 Then
-            unanswered = If(unanswered, Message(stray))
+            unanswered = If(unanswered, "'" & Message(stray) & "' was not expected")
             stray.DialogResult = DialogResult.Cancel
             waitingSince = Date.MaxValue
         End If
