@@ -95,7 +95,7 @@ Partial Class frmOptions
         Me.tabOptions.Controls.Add(Me.tabColors)
         Me.tabOptions.Location = New System.Drawing.Point(12, 12)
         Me.tabOptions.Name = "tabOptions"
-        Me.tabOptions.Size = New System.Drawing.Size(436, 384)
+        Me.tabOptions.Size = New System.Drawing.Size(436, 404)
         Me.tabOptions.TabIndex = 0
         '
         'tabGeneral
@@ -110,7 +110,7 @@ Partial Class frmOptions
         Me.tabGeneral.Controls.Add(Me.gpbDelete)
         Me.tabGeneral.Location = New System.Drawing.Point(4, 22)
         Me.tabGeneral.Name = "tabGeneral"
-        Me.tabGeneral.Size = New System.Drawing.Size(428, 358)
+        Me.tabGeneral.Size = New System.Drawing.Size(428, 378)
         Me.tabGeneral.TabIndex = 1
         Me.tabGeneral.Text = "General"
         '
@@ -123,7 +123,7 @@ Partial Class frmOptions
         Me.tabColors.Controls.Add(Me.cmdResetAllColors)
         Me.tabColors.Location = New System.Drawing.Point(4, 22)
         Me.tabColors.Name = "tabColors"
-        Me.tabColors.Size = New System.Drawing.Size(428, 358)
+        Me.tabColors.Size = New System.Drawing.Size(428, 378)
         Me.tabColors.TabIndex = 2
         Me.tabColors.Text = "Colors"
         '
@@ -291,7 +291,7 @@ Partial Class frmOptions
         '
         Me.gpbRestore.Controls.Add(Me.cmdRestoreRealmlist)
         Me.gpbRestore.Controls.Add(Me.cmdRestoreList)
-        Me.gpbRestore.Location = New System.Drawing.Point(6, 212)
+        Me.gpbRestore.Location = New System.Drawing.Point(6, 222)
         Me.gpbRestore.Name = "gpbRestore"
         Me.gpbRestore.Size = New System.Drawing.Size(206, 88)
         Me.gpbRestore.TabIndex = 20
@@ -323,7 +323,7 @@ Partial Class frmOptions
         '
         Me.gpbSize.Controls.Add(Me.cmdSaveWindowSize)
         Me.gpbSize.Controls.Add(Me.cmdSaveColumnWidths)
-        Me.gpbSize.Location = New System.Drawing.Point(212, 212)
+        Me.gpbSize.Location = New System.Drawing.Point(212, 222)
         Me.gpbSize.Name = "gpbSize"
         Me.gpbSize.Size = New System.Drawing.Size(206, 88)
         Me.gpbSize.TabIndex = 23
@@ -354,7 +354,7 @@ Partial Class frmOptions
         'gpbDelete
         '
         Me.gpbDelete.Controls.Add(Me.cmdEmptyList)
-        Me.gpbDelete.Location = New System.Drawing.Point(6, 294)
+        Me.gpbDelete.Location = New System.Drawing.Point(6, 314)
         Me.gpbDelete.Name = "gpbDelete"
         Me.gpbDelete.Size = New System.Drawing.Size(206, 58)
         Me.gpbDelete.TabIndex = 26
@@ -439,7 +439,7 @@ Partial Class frmOptions
         '
         Me.gpbTxtColors.Controls.Add(Me.cmdTxtBack)
         Me.gpbTxtColors.Controls.Add(Me.cmdTxtFore)
-        Me.gpbTxtColors.Location = New System.Drawing.Point(6, 88)
+        Me.gpbTxtColors.Location = New System.Drawing.Point(6, 98)
         Me.gpbTxtColors.Name = "gpbTxtColors"
         Me.gpbTxtColors.Size = New System.Drawing.Size(206, 88)
         Me.gpbTxtColors.TabIndex = 34
@@ -470,7 +470,7 @@ Partial Class frmOptions
         'gpbDgvColors
         '
         Me.gpbDgvColors.Controls.Add(Me.cmdDgvGrid)
-        Me.gpbDgvColors.Location = New System.Drawing.Point(212, 88)
+        Me.gpbDgvColors.Location = New System.Drawing.Point(212, 98)
         Me.gpbDgvColors.Name = "gpbDgvColors"
         Me.gpbDgvColors.Size = New System.Drawing.Size(206, 58)
         Me.gpbDgvColors.TabIndex = 37
@@ -491,7 +491,7 @@ Partial Class frmOptions
         '
         Me.cmdResetAllColors.BackColor = System.Drawing.Color.Transparent
         Me.cmdResetAllColors.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.cmdResetAllColors.Location = New System.Drawing.Point(16, 170)
+        Me.cmdResetAllColors.Location = New System.Drawing.Point(16, 196)
         Me.cmdResetAllColors.Name = "cmdResetAllColors"
         Me.cmdResetAllColors.Size = New System.Drawing.Size(186, 25)
         Me.cmdResetAllColors.TabIndex = 39
@@ -502,7 +502,7 @@ Partial Class frmOptions
         '
         Me.OK_Button.BackColor = System.Drawing.Color.Gainsboro
         Me.OK_Button.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.OK_Button.Location = New System.Drawing.Point(272, 404)
+        Me.OK_Button.Location = New System.Drawing.Point(272, 424)
         Me.OK_Button.Name = "OK_Button"
         Me.OK_Button.Size = New System.Drawing.Size(85, 25)
         Me.OK_Button.TabIndex = 40
@@ -513,7 +513,7 @@ Partial Class frmOptions
         '
         Me.Cancel_Button.BackColor = System.Drawing.Color.Gainsboro
         Me.Cancel_Button.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Cancel_Button.Location = New System.Drawing.Point(363, 404)
+        Me.Cancel_Button.Location = New System.Drawing.Point(363, 424)
         Me.Cancel_Button.Name = "Cancel_Button"
         Me.Cancel_Button.Size = New System.Drawing.Size(85, 25)
         Me.Cancel_Button.TabIndex = 41
@@ -527,7 +527,7 @@ Partial Class frmOptions
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.BackColor = System.Drawing.Color.Gainsboro
         Me.CancelButton = Me.Cancel_Button
-        Me.ClientSize = New System.Drawing.Size(460, 441)
+        Me.ClientSize = New System.Drawing.Size(460, 461)
         Me.Controls.Add(Me.tabOptions)
         Me.Controls.Add(Me.OK_Button)
         Me.Controls.Add(Me.Cancel_Button)

@@ -97,9 +97,10 @@ Module Harness
         If answers.Count > 0 Then
             Dim target = shown.LastOrDefault(answers.Peek().Key)
             If target IsNot Nothing Then
+                Dim act = answers.Dequeue().Value
                 waitingSince = Date.MaxValue
                 Try
-                    answers.Dequeue().Value.Invoke(target)
+                    act(target)
                 Catch ex As Exception
                     ' A failed answer fails the test; the dialog is closed so that the test goes on.
                     unanswered = If(unanswered, "'" & Message(target) & "' answered with: " & ex.Message)
