@@ -19,7 +19,7 @@ Module Harness
     Private waitingSince As Date = Date.MaxValue
 
     <STAThread()>
-    Function Main() As Integer
+    Sub Main()
         Dim server As Process = StartUpdateServer()
         Dim answerer As New Timer With {.Interval = 100}
         AddHandler answerer.Tick, AddressOf AnswerDialogs
@@ -41,8 +41,9 @@ Module Harness
         Next
         server.Kill()
         Console.WriteLine(passed & " passed, " & failed & " failed")
-        Return If(failed = 0, 0, 1)
-    End Function
+        ' Mono's browser and dialogs leave threads that would keep the process alive.
+        Environment.Exit(If(failed = 0, 0, 1))
+    End Sub
 
     ''' <summary>
     ''' The update server stand-in, reached as the HTTP proxy, publishes the program's own version
