@@ -177,7 +177,7 @@ Partial Class frmAdd
         Me.MinimizeBox = False
         Me.Name = "frmAdd"
         Me.ShowInTaskbar = False
-        Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterParent
+        Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
         Me.Text = "Add Server"
         Me.ResumeLayout(False)
         Me.PerformLayout()

@@ -140,7 +140,7 @@ Partial Class frmEditServer
         Me.MinimizeBox = False
         Me.Name = "frmEditServer"
         Me.ShowInTaskbar = False
-        Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterParent
+        Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
         Me.Text = "Edit Server"
         Me.ResumeLayout(False)
         Me.PerformLayout()

@@ -536,7 +536,7 @@ Partial Class frmOptions
         Me.MinimizeBox = False
         Me.Name = "frmOptions"
         Me.ShowInTaskbar = False
-        Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterParent
+        Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
         Me.Text = "Options"
         Me.gpbDgvColors.ResumeLayout(False)
         Me.gpbTxtColors.ResumeLayout(False)

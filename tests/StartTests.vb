@@ -28,9 +28,13 @@ Module StartTests
                 Equal("Please set your realmlist.wtf location.", main.txtCurrentRealm.Text, "realm box")
                 Equal("Please set your WoW.exe location.", main.txtCurrentPatch.Text, "patch box")
                 Check(Not File.Exists(Path.Combine(Folder, "version.txt")), "version.txt removed")
+                main.cxtPaths.PerformClick()
                 main.Close()
             End Sub)
         Global.Switchex.My.MyProject.Application.Run(New String() {})
+        ' The settings were saved on exit.
+        Switchex.My.MySettings.Default.Reload()
+        Equal(CheckState.Unchecked, Switchex.My.MySettings.Default.vPaths, "saved choice to hide the IP column")
     End Sub
 
 End Module

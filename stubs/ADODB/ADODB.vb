@@ -8,7 +8,6 @@ Imports Mono.Data.Sqlite
 Namespace ADODB
 
     Public Enum CursorLocationEnum
-        adUseServer = 2
         adUseClient = 3
     End Enum
 

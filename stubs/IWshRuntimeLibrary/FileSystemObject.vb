@@ -7,7 +7,6 @@ Namespace IWshRuntimeLibrary
     Public Enum IOMode
         ForReading = 1
         ForWriting = 2
-        ForAppending = 8
     End Enum
 
     <Runtime.InteropServices.ProgId("Scripting.FileSystemObject")>
@@ -45,7 +44,7 @@ Namespace IWshRuntimeLibrary
             If mode = IOMode.ForReading Then
                 reader = New StreamReader(path, ascii)
             Else
-                writer = New StreamWriter(path, mode = IOMode.ForAppending, ascii)
+                writer = New StreamWriter(path, False, ascii)
             End If
         End Sub
 
