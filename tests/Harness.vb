@@ -27,8 +27,8 @@ Module Harness
         Dim passed, failed As Integer
         For Each test In From t In GetType(Harness).Assembly.GetTypes() Where t.Name.EndsWith(If(Environment.GetEnvironmentVariable("ONLY"), "Tests"))
                          From m In t.GetMethods(BindingFlags.Public Or BindingFlags.Static) Order By t.Name, m.MetadataToken Select m
-            Reset()
             Try
+                Reset()
                 test.Invoke(Nothing, Nothing)
                 Check(unanswered Is Nothing, "dialog: " & unanswered)
                 Check(answers.Count = 0, answers.Count & " expected dialog(s) never shown")
