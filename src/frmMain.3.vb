@@ -94,7 +94,7 @@ Partial Friend Class frmMain
     Public Sub hlpChangelog_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles hlpChangelog.Click
         Dim chngLog As String = Application.StartupPath & "\changelog.txt"
         ' Opened explicitly in Notepad rather than through the .txt file association.
-        Process.Start("notepad.exe", chngLog)
+        Process.Start("notepad.exe", """" & chngLog & """")
     End Sub
     Public Sub hlpHelp_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles hlpHelp.Click
         Dim FileHelp As String = Application.StartupPath & "\Switchex" & ".chm"

@@ -36,6 +36,13 @@ Module HelpTests
         Equal("Version " & Reflection.Assembly.GetEntryAssembly().GetName().Version.ToString(), about.lblVersion.Text, "version")
     End Sub
 
+    Public Sub Changelog_OpensTheShippedChangelogInNotepad()
+        Dim main = StartMain()
+        Dim shown = ChildOutput(Sub() main.hlpChangelog.PerformClick())
+        Check(shown.Contains(File.ReadAllLines(Path.Combine(Folder, "changelog.txt"))(0)), "Notepad shows changelog.txt: " & shown)
+        Check(main.Visible, "the program stays open")
+    End Sub
+
     Public Sub Links_OpenInTheBuiltInBrowser_AnEmptySearchOpensNothing()
         Switchex.My.MySettings.Default.vBrowser = True
         Dim main = StartMain()
