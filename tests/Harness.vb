@@ -184,9 +184,10 @@ Module Harness
     ''' <summary>
     ''' Runs a statement on WoWServer.mdb, or reads the first column of a query's rows.
     ''' </summary>
-    Public Sub Sql(ByVal statement As String)
+    Public Sub Sql(ByVal statement As String, ByVal ParamArray values() As Object)
         Dim connection = Open()
-        connection.Execute(statement)
+        Dim command As New ADODB.Command With {.ActiveConnection = connection, .CommandText = statement}
+        command.Execute(, values)
         connection.Close()
     End Sub
 

@@ -97,7 +97,7 @@ Module OptionsTests
     Public Sub BackupAndRestore_CopyBothWays()
         Dim realmlist = Path.Combine(Game, "realmlist.wtf")
         Dim backup = Path.Combine(Game, "realmlist.bak")
-        Sql("UPDATE WoWPath SET WoWRLPath = '" & realmlist & "'")
+        Sql("UPDATE WoWPath SET WoWRLPath = ?", realmlist)
         Dim main = StartMain()
         ' A missing realmlist is reported.
         Reply("The file '" & realmlist & "' does not exist.", "OK")

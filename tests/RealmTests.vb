@@ -9,7 +9,7 @@ Module RealmTests
 
     Private Sub GameFiles(ByVal firstLine As String)
         File.WriteAllText(Realmlist, firstLine & vbCrLf & "set patchlist patch.example" & vbCrLf)
-        Sql("UPDATE WoWPath SET WoWRLPath = '" & Realmlist & "', WoWPathInfo = '" & WowExe & "'")
+        Sql("UPDATE WoWPath SET WoWRLPath = ?, WoWPathInfo = ?", Realmlist, WowExe)
         Sql("INSERT INTO ServerInfo VALUES ('Alpha', 'a.example', '', '', '', '')")
         Sql("INSERT INTO ServerInfo VALUES ('Bravo', 'b.example', '', '', '', '')")
     End Sub
@@ -82,7 +82,7 @@ Module RealmTests
         Dim main = StartMain()
         Switchex.modServer.sCurrentPatch()
         Equal("3.3.5.12340", main.txtCurrentPatch.Text, "patch box")
-        Sql("UPDATE WoWPath SET WoWPathInfo = '" & Path.Combine(Game, "Wow.exe") & "'")
+        Sql("UPDATE WoWPath SET WoWPathInfo = ?", Path.Combine(Game, "Wow.exe"))
         Switchex.modServer.sCurrentPatch()
         Equal("Please set your WoW.exe location.", main.txtCurrentPatch.Text, "patch box")
     End Sub
