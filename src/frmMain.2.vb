@@ -9,7 +9,8 @@ Partial Friend Class frmMain
     Private Sub cmdDelete_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdDelete.Click
         Dim cMsg As Short
         ' Makes the grid's current row the selected one, so SelectedRows(0) below is the row under
-        ' the cursor. This needs a current row in the grid.
+        ' the cursor. An empty grid has no current row, and then nothing is deleted.
+        If dgvServer.CurrentRow Is Nothing Then Exit Sub
         dgvServer.CurrentRow.Selected = True
         Dim aServerName As String = CStr(Me.dgvServer.SelectedRows(0).Cells(0).Value)
         ' Doubles single quotes so the name stays inside the SQL string literal, e.g. O'Brien
@@ -49,6 +50,8 @@ Partial Friend Class frmMain
 
 
     Private Sub cmdSet_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdSet.Click
+        ' An empty grid has no current row, and then no server is set.
+        If dgvServer.CurrentRow Is Nothing Then Exit Sub
         dgvServer.CurrentRow.Selected = True
         Dim aServerRL As String = CStr(Me.dgvServer.SelectedRows(0).Cells(1).Value)
 
@@ -95,6 +98,8 @@ Partial Friend Class frmMain
         Rst1 = Nothing
 
 errHandler:
+        ' Both paths close the connection, and its recordset with it, before any new one is opened.
+        Cnx1.Close()
         ' Runtime error 53 is "File not found", and a missing folder raises
         ' DirectoryNotFoundException. Either means the stored realmlist path no longer points to a file.
         If (Err.Number = 53) Or (TypeOf Err.GetException() Is System.IO.DirectoryNotFoundException) Then
@@ -180,6 +185,8 @@ errHandler:
         Exit Sub
 
 errHandler:
+        ' The connection that read the path is still open when Shell fails.
+        Cnx1.Close()
         If (Err.Number = 53) Then
             MsgBox("The location that you have selected for Wow.exe does not exist or does not contain Wow.exe.")
             frmOptions.cdgPathOpen.Filter = "Executable (*.exe)|*.exe|All Files (*.*)|*.*"
@@ -187,28 +194,32 @@ errHandler:
             frmOptions.cdgPathOpen.ShowDialog()
 
             Dim aWoWEXEPath As String = frmOptions.cdgPathOpen.FileName
+            ' An empty FileName means the dialog was cancelled, and the stored path is left
+            ' unchanged.
+            If Not aWoWEXEPath = "" Then
 
-            connectionString = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & Application.StartupPath & "\WoWServer.mdb;Persist Security Info=False"
+                connectionString = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & Application.StartupPath & "\WoWServer.mdb;Persist Security Info=False"
 
-            Cnx1 = New ADODB.Connection
+                Cnx1 = New ADODB.Connection
 
-            'Specifies connection string.
-            Cnx1.ConnectionString = connectionString
-            Cnx1.Open()
+                'Specifies connection string.
+                Cnx1.ConnectionString = connectionString
+                Cnx1.Open()
 
-            strSQL = ""
-            strSQL = strSQL & "UPDATE WoWPath "
-            ' Quotes are doubled so a path containing an apostrophe stays inside the SQL literal.
-            ' There is no WHERE clause, so every WoWPath row is updated.
-            strSQL = strSQL & "SET WoWPathInfo = '" & Replace(aWoWEXEPath, "'", "''") & "'"
-            Cnx1.Execute(strSQL)
+                strSQL = ""
+                strSQL = strSQL & "UPDATE WoWPath "
+                ' Quotes are doubled so a path containing an apostrophe stays inside the SQL literal.
+                ' There is no WHERE clause, so every WoWPath row is updated.
+                strSQL = strSQL & "SET WoWPathInfo = '" & Replace(aWoWEXEPath, "'", "''") & "'"
+                Cnx1.Execute(strSQL)
 
-            Cnx1.Close()
+                Cnx1.Close()
 
-            MsgBox("WoW Path successfully changed to '" & aWoWEXEPath & "'!", MsgBoxStyle.Information + _
-                    MsgBoxStyle.OkOnly, "Success")
-            ' Refreshes the patch display from the newly stored game path.
-            sCurrentPatch()
+                MsgBox("WoW Path successfully changed to '" & aWoWEXEPath & "'!", MsgBoxStyle.Information + _
+                        MsgBoxStyle.OkOnly, "Success")
+                ' Refreshes the patch display from the newly stored game path.
+                sCurrentPatch()
+            End If
         Else
             MsgBox("ERROR" & vbCrLf & vbCrLf _
                    & CStr(Err.Number) & ": " & Err.Description)

@@ -214,7 +214,8 @@ Partial Friend Class frmMain
         str = InStr(1, txt, Chr(13) + Chr(10), 0)
 
         rep = Mid(txt, 15, str - HH_HELP_CONTEXT)
-        txt = Replace(txt, rep, strServer)
+        ' Only the first occurrence from position 15 on, the value on the first line, is replaced.
+        txt = Mid(txt, 1, 14) & Replace(txt, rep, strServer, 15, 1)
 
         ' 2 = ForWriting, which truncates the file before the whole modified text is written back.
         ts = objFile.OpenAsTextStream(2, 0)
@@ -271,10 +272,14 @@ Partial Friend Class frmMain
         Call sRefresh()
     End Sub
     Private Sub cmdEditServer_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdEditServer.Click
+        ' frmEditServer shows the grid's current row, which an empty grid does not have.
+        If dgvServer.CurrentRow Is Nothing Then Exit Sub
         frmEditServer.ShowDialog()
     End Sub
     Private Sub cmdOpenWebsite_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdOpenWebsite.Click
-        ' Selecting the current row first makes SelectedRows non-empty when nothing was selected.
+        ' Selecting the current row first makes SelectedRows non-empty when nothing was selected. An
+        ' empty grid has no current row, and then no website is opened.
+        If dgvServer.CurrentRow Is Nothing Then Exit Sub
         dgvServer.CurrentRow.Selected = True
 
         ' server is never assigned, so it is 0 and the first selected row is used.
@@ -640,18 +645,20 @@ Partial Friend Class frmMain
             My.Computer.FileSystem.DeleteFile(lstUpdate)
         End If
 
+        ' An unreachable update host, or a text that is no version, ends the check in errHandler.
+        On Error GoTo errHandler
         My.Computer.Network.DownloadFile("http://updates.example/version.txt", lstUpdate)
 
-        updateNew = My.Computer.FileSystem.ReadAllText(lstUpdate)
+        updateNew = My.Computer.FileSystem.ReadAllText(lstUpdate).Trim()
         Debug.Print(updateNew)
 
-        ' Both values are compared as strings, character by character, not as version numbers. The
-        ' downloaded text counts as newer only when it sorts after Version.ToString as text.
-        If updateText >= updateNew Then
+        ' Both values are compared as version numbers, part by part, so 1.0.10.0 is newer than
+        ' 1.0.9.0. A line break that ends the downloaded text is trimmed off first.
+        If New Version(updateText) >= New Version(updateNew) Then
             If blnUpdatesButton = True Then
                 MsgBox("There are no updates available at this time.", , "No Updates")
             End If
-        ElseIf updateText < updateNew Then
+        ElseIf New Version(updateText) < New Version(updateNew) Then
             mbResultA = MessageBox.Show(Me, "Update available!" + vbCrLf + vbCrLf + "VERSIONS:" + vbCrLf + "Current: " + updateText + vbCrLf + "Update: " + updateNew + vbCrLf + vbCrLf + "Click OK to download.", "Check for Updates", MessageBoxButtons.OKCancel)
 
             If mbResultA = System.Windows.Forms.DialogResult.OK Then
@@ -669,6 +676,15 @@ Partial Friend Class frmMain
         ' The downloaded file is removed once read, so the next check starts with no copy on disk.
         My.Computer.FileSystem.DeleteFile(lstUpdate)
         ' Reset here so a later timer-driven check does not show the "no updates" message.
+        blnUpdatesButton = False
+        Exit Sub
+
+errHandler:
+        ' The check at start stays silent, as the timer's check does when nothing is found.
+        If blnUpdatesButton = True Then
+            MsgBox("Error Number: " & Err.Number & vbCrLf _
+                   & "Error Description: " & vbCrLf & Err.Description, MsgBoxStyle.OkOnly, "Error")
+        End If
         blnUpdatesButton = False
     End Sub
 End Class

@@ -14,8 +14,12 @@ Module HelpTests
         Switchex.My.MySettings.Default.vBrowser = True
         Dim main = StartMain()
         Dim own = GetType(Switchex.frmMain).Assembly.GetName().Version.ToString()
-        File.WriteAllText(VersionFile, "9.9.9.9")
         Try
+            ' A line break that ends the published text is no part of the version.
+            File.WriteAllText(VersionFile, own & vbLf)
+            Reply("There are no updates available at this time.", "OK")
+            main.CheckForUpdatesToolStripMenuItem.PerformClick()
+            File.WriteAllText(VersionFile, "9.9.9.9")
             Reply("Update available!" & vbCrLf & vbCrLf & "VERSIONS:" & vbCrLf & "Current: " & own & vbCrLf & "Update: 9.9.9.9" & vbCrLf & vbCrLf & "Click OK to download.", "OK")
             main.CheckForUpdatesToolStripMenuItem.PerformClick()
             Check(Browser().Visible, "the download page opens in frmBrowser")

@@ -65,8 +65,11 @@ Module OptionsTests
     End Sub
 
     Public Sub BuiltInBrowser_SavedByOkDecidesWhereAWebsiteOpens()
-        Sql("INSERT INTO ServerInfo VALUES ('Alpha', 'a.example', 'http://a.example/', '', '', '')")
         Dim main = StartMain()
+        ' With no server in the list, there is no website to open.
+        main.cmdOpenWebsite.PerformClick()
+        Sql("INSERT INTO ServerInfo VALUES ('Alpha', 'a.example', 'http://a.example/', '', '', '')")
+        main.RefreshServerListToolStripMenuItem.PerformClick()
         Options.chkBrowser.Checked = True
         Options.OK_Button.PerformClick()
         Check(Switchex.My.MySettings.Default.vBrowser, "vBrowser saved")

@@ -34,6 +34,8 @@ Module RealmTests
 
     Public Sub SetServer_WithTheRealmlistMissing_AsksForItAndStoresIt()
         Dim main = StartMain()
+        ' With no server in the list, there is none to set.
+        main.cmdSet.PerformClick()
         Sql("INSERT INTO ServerInfo VALUES ('Alpha', 'a.example', '', '', '', '')")
         main.RefreshServerListToolStripMenuItem.PerformClick()
         ' Cancelled, nothing is stored.
@@ -69,6 +71,11 @@ Module RealmTests
 
     Public Sub OpenWoW_WithTheGameMissing_AsksForItStoresItAndShowsItsPatch()
         Dim main = StartMain()
+        ' Cancelled, nothing is stored.
+        Reply("The location that you have selected for Wow.exe does not exist or does not contain Wow.exe.", "OK")
+        Answer(Sub(box) Click(box, "Cancel"))
+        main.cmdWoW.PerformClick()
+        Equal("C:\Program Files\World of Warcraft\Wow.exe", Rows("SELECT WoWPathInfo FROM WoWPath")(0), "stored path after Cancel")
         Reply("The location that you have selected for Wow.exe does not exist or does not contain Wow.exe.", "OK")
         Pick(WowExe)
         Reply("WoW Path successfully changed to '" & WowExe & "'!", "OK")

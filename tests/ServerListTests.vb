@@ -36,8 +36,11 @@ Module ServerListTests
     End Sub
 
     Public Sub EditServer_ShowsTheCurrentRowAndSavesTheNewValues()
-        TwoServers()
         Dim main = StartMain()
+        ' With no server in the list, there is none to edit.
+        main.cmdEditServer.PerformClick()
+        TwoServers()
+        main.RefreshServerListToolStripMenuItem.PerformClick()
         main.dgvServer.CurrentCell = main.dgvServer.Rows(1).Cells(0)
         Answer(Sub(f)
                    Dim edit = CType(f, Switchex.frmEditServer)
@@ -70,6 +73,12 @@ Module ServerListTests
         main.cmdDelete.PerformClick()
         Equal("Alpha", Column(main, 0), "after Yes")
         Equal("Alpha", String.Join(",", Rows("SELECT ServerName FROM ServerInfo")), "stored names")
+        ' Once the list is empty, there is no row to delete and nothing is asked.
+        main.dgvServer.CurrentCell = main.dgvServer.Rows(0).Cells(0)
+        Reply("Are you sure you want to delete Alpha?", "Yes")
+        main.cmdDelete.PerformClick()
+        main.cmdDelete.PerformClick()
+        Equal("", Column(main, 0), "after the last row")
     End Sub
 
     Public Sub RefreshServerList_ReadsTheTableAgain()

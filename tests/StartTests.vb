@@ -37,4 +37,20 @@ Module StartTests
         Equal(CheckState.Unchecked, Switchex.My.MySettings.Default.vPaths, "saved choice to hide the IP column")
     End Sub
 
+    Public Sub Start_WithTheUpdateHostUnreachable_StaysSilentAndShowsTheRealmAndPatch()
+        Dim own = File.ReadAllText(VersionFile)
+        ' With no version file, the update server answers 404, and the download fails as it does
+        ' when the host can't be reached.
+        File.Delete(VersionFile)
+        Switchex.My.MySettings.Default.vUpdates = True
+        Try
+            Dim main = StartMain()
+            Pump(3500)
+            Equal("Please set your realmlist.wtf location.", main.txtCurrentRealm.Text, "realm box")
+            Equal("Please set your WoW.exe location.", main.txtCurrentPatch.Text, "patch box")
+        Finally
+            File.WriteAllText(VersionFile, own)
+        End Try
+    End Sub
+
 End Module

@@ -1,7 +1,7 @@
 ' Stand-in for the program's update server, which can't be had here. It listens on 127.0.0.1 and
-' answers a GET for any address ending in /version.txt with the version that a version file holds,
-' and 404 for anything else. The program reaches it as its HTTP proxy (http_proxy), so a request
-' line carries the full address.
+' answers a GET for any address ending in /version.txt with the text of a version file, as it
+' stands, and 404 for anything else or while there is no such file. The program reaches it as its
+' HTTP proxy (http_proxy), so a request line carries the full address.
 ' Usage: mono UpdateServer.exe PORT VERSION-FILE
 Imports System.IO
 Imports System.Net
@@ -23,9 +23,9 @@ Module UpdateServer
                 Loop
                 Dim status As String = "404 Not Found"
                 Dim body As String = ""
-                If request.Length = 3 AndAlso request(0) = "GET" AndAlso request(1).EndsWith("/version.txt") Then
+                If request.Length = 3 AndAlso request(0) = "GET" AndAlso request(1).EndsWith("/version.txt") AndAlso File.Exists(args(1)) Then
                     status = "200 OK"
-                    body = File.ReadAllText(args(1)).Trim()
+                    body = File.ReadAllText(args(1))
                 End If
                 Dim answer() As Byte = Encoding.ASCII.GetBytes("HTTP/1.1 " & status & vbCrLf & "Content-Type: text/plain" & vbCrLf &
                     "Content-Length: " & body.Length & vbCrLf & "Connection: close" & vbCrLf & vbCrLf & body)
