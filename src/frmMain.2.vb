@@ -28,12 +28,18 @@ Partial Friend Class frmMain
             Cnx1.Open()
 
             Dim strSQL As String = ""
-            ' Jet accepts DELETE *. Every row whose ServerName matches is removed, so duplicate
-            ' names all go together.
+            ' Jet accepts DELETE *. The row's other five values must match too, so another server
+            ' with the same name stays; they go in as parameters.
             strSQL = strSQL & "DELETE * "
             strSQL = strSQL & "FROM ServerInfo "
             strSQL = strSQL & "WHERE ServerName = '" & aServerName & "'"
-            Cnx1.Execute(strSQL)
+            strSQL = strSQL & " AND ServerPath = ? AND ServerWebsite = ? AND ServerPatch = ? AND ServerRating = ? AND ServerNotes = ?"
+            Dim Cmd1 As New ADODB.Command
+            Cmd1.ActiveConnection = Cnx1
+            Cmd1.CommandText = strSQL
+            With Me.dgvServer.SelectedRows(0)
+                Cmd1.Execute(, New Object() {.Cells(1).Value, .Cells(2).Value, .Cells(3).Value, .Cells(4).Value, .Cells(5).Value})
+            End With
 
             Cnx1.Close()
             sRefresh()

@@ -675,6 +675,9 @@ Module modColors
 
         cnStart.Open()
 
+        ' The first connection is closed before the variable takes the second.
+        cnStart.Close()
+
         cnStart = New ADODB.Connection
 
         cnStart.ConnectionString = strCon
@@ -926,6 +929,9 @@ Module modColors
             End If
 
         End With
+
+        ' Closing the connection also closes its recordset.
+        cnStart.Close()
 
     End Sub
 

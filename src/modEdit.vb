@@ -42,12 +42,13 @@ Module modEdit
             .LockType = 3
         End With
 
-        ' The delete must run before the add. Both match on ServerName, so adding first and then
-        ' deleting would also remove the new row whenever the name was not changed.
+        ' The delete must run before the add. The delete matches the row's values, so adding first
+        ' and then deleting would also remove the new row whenever nothing was changed.
         Call sDelete()
         Call sAdd()
 
         ADORecordset = Nothing
+        ADODataConnection.Close()
     End Sub
 #End Region
 
@@ -87,11 +88,17 @@ Module modEdit
         'The current row is used to find the first cell (containing the server name) and search for this value.
         'This value is then matched within the table and deleted accordingly.
         ADODatabaseUpdateSQLDelete = ADODatabaseUpdateSQLDelete & "WHERE ServerName = '" & Replace(strOriginalName, "'", "''") & "'"
+        ' The row's other five values must match too, so another server with the same name stays.
+        ADODatabaseUpdateSQLDelete = ADODatabaseUpdateSQLDelete & " AND ServerPath = ? AND ServerWebsite = ? AND ServerPatch = ? AND ServerRating = ? AND ServerNotes = ?"
 
-        ' Every row whose ServerName matches is deleted, so duplicate names all go at once.
         ' Doubling each quote keeps a name with an apostrophe a valid literal, e.g. Bob's becomes
-        ' 'Bob''s'.
-        ADODataConnection.Execute(ADODatabaseUpdateSQLDelete)
+        ' 'Bob''s'. The other values go in as parameters, in the order of the conditions.
+        Dim ADOCommand As New ADODB.Command
+        ADOCommand.ActiveConnection = ADODataConnection
+        ADOCommand.CommandText = ADODatabaseUpdateSQLDelete
+        With frmMain.dgvServer.SelectedRows(intDatagridRow)
+            ADOCommand.Execute(, New Object() {.Cells(1).Value, .Cells(2).Value, .Cells(3).Value, .Cells(4).Value, .Cells(5).Value})
+        End With
 
         ADODataConnection.Close()
 
@@ -128,12 +135,15 @@ Module modEdit
         'The line below contains the SQL statement which will do the database update
         Dim ADODatabaseUpdateSQLADD As String
         ADODatabaseUpdateSQLADD = ""
-        ADODatabaseUpdateSQLADD = ADODatabaseUpdateSQLADD & "INSERT INTO ServerInfo (ServerName, ServerPath, ServerWebsite, ServerRating) "
-        ' Each value has its quotes doubled, as in the delete. Patch and notes are not set here,
-        ' so an edited row loses any values it had in those columns.
-        ADODatabaseUpdateSQLADD = ADODatabaseUpdateSQLADD & "VALUES ('" & Replace(strName, "'", "''") & "', '" & Replace(strIP, "'", "''") & "' , '" & Replace(strWebsite, "'", "''") & "', '" & Replace(strRating, "'", "''") & "')"
+        ADODatabaseUpdateSQLADD = ADODatabaseUpdateSQLADD & "INSERT INTO ServerInfo (ServerName, ServerPath, ServerWebsite, ServerRating, ServerPatch, ServerNotes) "
+        ' Each edited value has its quotes doubled, as in the delete. Patch and notes can't be
+        ' edited: the row keeps those of the selected grid row, which go in as parameters.
+        ADODatabaseUpdateSQLADD = ADODatabaseUpdateSQLADD & "VALUES ('" & Replace(strName, "'", "''") & "', '" & Replace(strIP, "'", "''") & "' , '" & Replace(strWebsite, "'", "''") & "', '" & Replace(strRating, "'", "''") & "', ?, ?)"
 
-        ADODataConnection.Execute(ADODatabaseUpdateSQLADD)
+        Dim ADOCommand As New ADODB.Command
+        ADOCommand.ActiveConnection = ADODataConnection
+        ADOCommand.CommandText = ADODatabaseUpdateSQLADD
+        ADOCommand.Execute(, New Object() {frmMain.dgvServer.SelectedRows(0).Cells(3).Value, frmMain.dgvServer.SelectedRows(0).Cells(5).Value})
 
         ADODataConnection.Close()
         ADODataConnection = Nothing

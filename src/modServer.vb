@@ -101,6 +101,7 @@ Module modServer
         ADODatabaseUpdateSQLDelete = ADODatabaseUpdateSQLDelete & "SET `SortColumn` = " & intSorting & ", `SortOrder` = " & intOrderID
 
         ADODataConnection.Execute(ADODatabaseUpdateSQLDelete)
+        ADODataConnection.Close()
 
         If intOrderID = 1 Then
             frmMain.dgvServer.Sort(frmMain.dgvServer.Columns(intSorting), ComponentModel.ListSortDirection.Ascending)
@@ -186,6 +187,7 @@ Module modServer
         End If
 
         ADORecordSet = Nothing
+        ADODataConnection.Close()
 
     End Sub
 
@@ -239,6 +241,7 @@ Module modServer
         End If
 
         ADORecordSet = Nothing
+        ADODataConnection.Close()
     End Sub
 
     Public Sub sChangeColumnWidths()
@@ -272,6 +275,7 @@ Module modServer
         ADODatabaseUpdateSQLDelete = ADODatabaseUpdateSQLDelete & "SET `Column0` = " & WidthColumn0 & ", `Column1` = " & WidthColumn1 & ", `Column2` = " & WidthColumn2 & ", `Column3` = " & WidthColumn3 & ", `Column4` = " & WidthColumn4 & ", `Column5` = " & WidthColumn5
 
         ADODataConnection.Execute(ADODatabaseUpdateSQLDelete)
+        ADODataConnection.Close()
     End Sub
 
     ''' <summary>
@@ -322,6 +326,7 @@ Module modServer
         End If
 
         ADORecordSet = Nothing
+        ADODataConnection.Close()
     End Sub
 
     Sub sChangeWindowSize()
@@ -352,6 +357,7 @@ Module modServer
         ADODatabaseUpdateSQLDelete = ADODatabaseUpdateSQLDelete & "SET `Width` = " & intWidth & ", `Height` = " & intHeight
 
         ADODataConnection.Execute(ADODatabaseUpdateSQLDelete)
+        ADODataConnection.Close()
     End Sub
 
     ''' <summary>
@@ -414,8 +420,10 @@ Module modServer
             ' 14-character prefix "set realmlist ". For example, "set realmlist myhost" followed
             ' by CRLF gives "myhost".
             intEndLocation = InStr(1, strOverAll, vbCrLf)
-            ' If there is no CRLF, InStr returns 0. A first line shorter than 15 characters also
-            ' gives a negative length, and Mid then raises error 5.
+            ' With no CRLF, InStr returns 0 and the file's single line ends where the text ends.
+            If intEndLocation = 0 Then intEndLocation = Len(strOverAll) + 1
+            ' A first line shorter than 15 characters gives a negative length, and Mid then
+            ' raises error 5.
             strFinal = Mid(strOverAll, 15, (intEndLocation - 15))
             frmMain.txtCurrentRealm.Text = strFinal
         End If
@@ -424,6 +432,7 @@ Module modServer
         ADODataConnection.Close()
         Exit Sub
 FileError:
+        ADODataConnection.Close()
         ' Error 53 is file not found. It usually means the path stored in WoWPath is not set or is
         ' stale.
         If Err.Number = 53 Then
@@ -493,6 +502,7 @@ FileError:
         ADODataConnection.Close()
         Exit Sub
 PatchFileError:
+        ADODataConnection.Close()
         If Err.Number = 53 Then
             frmMain.txtCurrentPatch.Text = "Please set your WoW.exe location."
         ElseIf Err.Number = 0 Then

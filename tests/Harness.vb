@@ -223,6 +223,17 @@ Module Harness
         If Not Object.Equals(expected, actual) Then Throw New Exception(what & ": expected <" & CStr(expected) & "> but was <" & CStr(actual) & ">")
     End Sub
 
+    <DllImport("libc")> Private Function readlink(ByVal path As String, ByVal buffer As Byte(), ByVal size As Integer) As Integer
+    End Function
+
+    ''' <summary>
+    ''' How many of this process's open files are WoWServer.mdb: each open connection holds one.
+    ''' </summary>
+    Public Function OpenDatabaseFiles() As Integer
+        Dim target(4095) As Byte
+        Return Directory.GetFiles("/proc/self/fd").Count(Function(fd) Text.Encoding.UTF8.GetString(target, 0, Math.Max(0, readlink(fd, target, target.Length))).EndsWith(Path.DirectorySeparatorChar & "WoWServer.mdb"))
+    End Function
+
     <DllImport("libc")> Private Function dup(ByVal fd As Integer) As Integer
     End Function
     <DllImport("libc")> Private Function dup2(ByVal fd As Integer, ByVal fd2 As Integer) As Integer

@@ -51,10 +51,12 @@ Module OptionsTests
         Equal(Color.DarkRed.ToArgb(), Switchex.My.MyProject.Forms.frmAdd.BackColor.ToArgb(), "Add Server background")
         Equal(Color.Yellow.ToArgb(), main.cmdSet.ForeColor.ToArgb(), "button text")
         Options.OK_Button.PerformClick()
+        Equal(0, OpenDatabaseFiles(), "connections left open by OK")
         Equal(CStr(Color.DarkRed.ToArgb()), Rows("SELECT WinBack FROM Colors")(0), "saved background")
 
         main.Close()
         main = StartMain()
+        Equal(0, OpenDatabaseFiles(), "connections left open at start")
         Equal(Color.DarkRed.ToArgb(), main.BackColor.ToArgb(), "background at the next start")
         Equal(Color.Yellow.ToArgb(), main.cmdSet.ForeColor.ToArgb(), "button text at the next start")
         Options.tabOptions.SelectedTab = Options.tabColors

@@ -55,6 +55,10 @@ Module RealmTests
         Dim main = StartMain()
         Switchex.modServer.sCurrentRealm()
         Equal("old.example", main.txtCurrentRealm.Text, "realm box")
+        ' A single line with no line break ends where the file ends.
+        File.WriteAllText(Realmlist, "set realmlist solo.example")
+        Switchex.modServer.sCurrentRealm()
+        Equal("solo.example", main.txtCurrentRealm.Text, "realm box of a file with no line break")
         File.WriteAllText(Realmlist, "set x" & vbCrLf)
         Reply("Something appears to be wrong with the length of your realmlist.wtf file. Try to restore a backup, and if that doesn't work, please find a default realmlist.wtf file somewhere.", "OK")
         Switchex.modServer.sCurrentRealm()

@@ -53,30 +53,38 @@ Module ServerListTests
                End Sub)
         main.cmdEditServer.PerformClick()
         Equal("Alpha,Bravo Two", String.Join(",", Rows("SELECT ServerName FROM ServerInfo ORDER BY ServerName")), "names")
-        Equal("b2.example|http://b2.example|8", Rows("SELECT ServerPath || '|' || ServerWebsite || '|' || ServerRating AS ServerPath FROM ServerInfo WHERE ServerName = 'Bravo Two'")(0), "edited row")
+        ' Patch and notes, which the dialog doesn't show, are kept.
+        Equal("b2.example|http://b2.example|2.4.3|8|second", Rows("SELECT ServerPath || '|' || ServerWebsite || '|' || ServerPatch || '|' || ServerRating || '|' || ServerNotes AS ServerPath FROM ServerInfo WHERE ServerName = 'Bravo Two'")(0), "edited row")
         Equal("Alpha,Bravo Two", Column(main, 0), "grid")
-        ' Saved with its name unchanged, a server is still there once.
+        ' Saved with its name unchanged, a server is still there once, and another server of the
+        ' same name stays.
+        Sql("INSERT INTO ServerInfo VALUES ('Alpha', 'a2.example', '', '', '', '')")
+        main.RefreshServerListToolStripMenuItem.PerformClick()
         main.dgvServer.CurrentCell = main.dgvServer.Rows(0).Cells(0)
         Answer(Sub(f) CType(f, Switchex.frmEditServer).cmdSave.PerformClick())
         main.cmdEditServer.PerformClick()
-        Equal(1, Rows("SELECT ServerName FROM ServerInfo WHERE ServerName = 'Alpha'").Count, "rows named Alpha")
+        Equal("a.example,a2.example", String.Join(",", Rows("SELECT ServerPath FROM ServerInfo WHERE ServerName = 'Alpha' ORDER BY ServerPath")), "servers named Alpha")
     End Sub
 
     Public Sub DeleteServer_AsksFirst()
         TwoServers()
+        ' Deleting one of two servers named Bravo leaves the other.
+        Sql("INSERT INTO ServerInfo VALUES ('Bravo', 'b2.example', '', '', '', '')")
         Dim main = StartMain()
         main.dgvServer.CurrentCell = main.dgvServer.Rows(1).Cells(0)
         Reply("Are you sure you want to delete Bravo?", "No")
         main.cmdDelete.PerformClick()
-        Equal("Alpha,Bravo", Column(main, 0), "after No")
+        Equal("Alpha,Bravo,Bravo", Column(main, 0), "after No")
         Reply("Are you sure you want to delete Bravo?", "Yes")
         main.cmdDelete.PerformClick()
-        Equal("Alpha", Column(main, 0), "after Yes")
-        Equal("Alpha", String.Join(",", Rows("SELECT ServerName FROM ServerInfo")), "stored names")
+        Equal("Alpha,Bravo", Column(main, 0), "after Yes")
+        Equal("Alpha,Bravo", String.Join(",", Rows("SELECT ServerName FROM ServerInfo ORDER BY ServerName")), "stored names")
         ' Once the list is empty, there is no row to delete and nothing is asked.
-        main.dgvServer.CurrentCell = main.dgvServer.Rows(0).Cells(0)
-        Reply("Are you sure you want to delete Alpha?", "Yes")
-        main.cmdDelete.PerformClick()
+        For Each name In {"Alpha", "Bravo"}
+            main.dgvServer.CurrentCell = main.dgvServer.Rows(0).Cells(0)
+            Reply("Are you sure you want to delete " & name & "?", "Yes")
+            main.cmdDelete.PerformClick()
+        Next
         main.cmdDelete.PerformClick()
         Equal("", Column(main, 0), "after the last row")
     End Sub

@@ -35,11 +35,10 @@ Namespace ADODB
         End Sub
 
         ''' <summary>
-        ''' Runs a statement that returns no rows. Jet's "DELETE * FROM" is SQLite's "DELETE FROM".
+        ''' Runs a statement that returns no rows.
         ''' </summary>
         Public Sub Execute(ByVal CommandText As String)
-            CommandText = Regex.Replace(CommandText, "^\s*DELETE\s+\*\s+FROM", "DELETE FROM", RegexOptions.IgnoreCase)
-            Using statement As New SqliteCommand(CommandText, Database)
+            Using statement As New SqliteCommand(Jet(CommandText), Database)
                 statement.ExecuteNonQuery()
             End Using
         End Sub
@@ -47,6 +46,13 @@ Namespace ADODB
         Public Sub Close()
             Database.Close()
         End Sub
+
+        ''' <summary>
+        ''' Jet's "DELETE * FROM" is SQLite's "DELETE FROM".
+        ''' </summary>
+        Friend Shared Function Jet(ByVal CommandText As String) As String
+            Return Regex.Replace(CommandText, "^\s*DELETE\s+\*\s+FROM", "DELETE FROM", RegexOptions.IgnoreCase)
+        End Function
     End Class
 
     ''' <summary>
@@ -57,7 +63,7 @@ Namespace ADODB
         Public Property CommandText As String
 
         Public Sub Execute(Optional ByVal RecordsAffected As Object = Nothing, Optional ByVal Parameters As Object() = Nothing)
-            Using statement As New SqliteCommand(CommandText, ActiveConnection.Database)
+            Using statement As New SqliteCommand(Connection.Jet(CommandText), ActiveConnection.Database)
                 If Parameters IsNot Nothing Then
                     For Each value In Parameters
                         statement.Parameters.Add(New SqliteParameter With {.Value = value})
