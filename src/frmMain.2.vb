@@ -17,7 +17,7 @@ Partial Friend Class frmMain
         ' becomes O''Brien.
         aServerName = Replace(aServerName, "'", "''")
 
-        cMsg = CShort(MsgBox("Are you sure you want to delete " & aServerName & "?", MsgBoxStyle.YesNo + MsgBoxStyle.Question, "Delete"))
+        cMsg = CShort(MsgBox("Are you sure you want to delete " & Me.dgvServer.SelectedRows(0).Cells(0).Value & "?", MsgBoxStyle.YesNo + MsgBoxStyle.Question, "Delete"))
         If cMsg = vbYes Then
             Dim connectionString As String = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & Application.StartupPath & "\WoWServer.mdb;Persist Security Info=False"
 

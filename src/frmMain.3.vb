@@ -341,6 +341,8 @@ Partial Friend Class frmMain
         If frmSearch = "" Then
             Me.Show() 'Does nothing.
         Else
+            ' Escapes the term, so characters such as & # + reach the site's query as typed.
+            frmSearch = Uri.EscapeDataString(frmSearch)
             If My.Settings.vBrowser = True Then
                 frmBrowser.Show()
                 frmBrowser.webBrowser.Navigate("http://wow.allakhazam.com/search.html?q=" & frmSearch)
@@ -355,6 +357,7 @@ Partial Friend Class frmMain
         If frmSearch = "" Then
             Me.Show() 'Does nothing.
         Else
+            frmSearch = Uri.EscapeDataString(frmSearch)
             If My.Settings.vBrowser = True Then
                 frmBrowser.Show()
                 frmBrowser.webBrowser.Navigate("http://www.gotwarcraft.com/search.php?cx=YOUR_SEARCH_ENGINE_ID&cof=FORID%3A11&ie=ISO-8859-1&q=" & frmSearch & "&sa=Search#0")
@@ -369,6 +372,7 @@ Partial Friend Class frmMain
         If frmSearch = "" Then
             Me.Show() 'Does nothing.
         Else
+            frmSearch = Uri.EscapeDataString(frmSearch)
             If My.Settings.vBrowser = True Then
                 frmBrowser.Show()
                 frmBrowser.webBrowser.Navigate("http://thottbot.com/?s=" & frmSearch)
@@ -383,6 +387,7 @@ Partial Friend Class frmMain
         If frmSearch = "" Then
             Me.Show() 'Does nothing.
         Else
+            frmSearch = Uri.EscapeDataString(frmSearch)
             If My.Settings.vBrowser = True Then
                 frmBrowser.Show()
                 frmBrowser.webBrowser.Navigate("http://www.wowwiki.com/Special:Search?search=" & frmSearch & "&go=1")
