@@ -1,10 +1,10 @@
 Partial Friend Class frmMain
     Inherits System.Windows.Forms.Form
     ''' <summary>
-    ''' Used only in sRealmChange, as the length offset passed to Mid together with start position
-    ''' 15.
+    ''' Where the realm starts on the realmlist's first line, after the 14 characters of
+    ''' "set realmlist ".
     ''' </summary>
-    Const HH_HELP_CONTEXT = 15
+    Const REALM_START = 15
 
     ''' <summary>
     ''' Startup order: back up the list, load it, apply colours and saved widths, sync column
@@ -200,7 +200,7 @@ Partial Friend Class frmMain
     Sub sRealmChange(ByVal strPath As String, ByVal strServer As String)
         Dim fso = CreateObject("Scripting.Filesystemobject")
         Dim txt As String
-        Dim str As Integer
+        Dim intEndLocation As Integer
         Dim rep As String
 
         Dim objFile = fso.GetFile(strPath)
@@ -211,11 +211,11 @@ Partial Friend Class frmMain
         txt = txt
 
         ' Position of the first CRLF, or 0 if the file has none.
-        str = InStr(1, txt, Chr(13) + Chr(10), 0)
+        intEndLocation = InStr(1, txt, vbCrLf, CompareMethod.Binary)
 
-        rep = Mid(txt, 15, str - HH_HELP_CONTEXT)
-        ' Only the first occurrence from position 15 on, the value on the first line, is replaced.
-        txt = Mid(txt, 1, 14) & Replace(txt, rep, strServer, 15, 1)
+        rep = Mid(txt, REALM_START, intEndLocation - REALM_START)
+        ' Only the first occurrence from REALM_START on, the value on the first line, is replaced.
+        txt = Mid(txt, 1, 14) & Replace(txt, rep, strServer, REALM_START, 1)
 
         ' 2 = ForWriting, which truncates the file before the whole modified text is written back.
         ts = objFile.OpenAsTextStream(2, 0)
@@ -336,63 +336,63 @@ Partial Friend Class frmMain
 
     Private Sub SearchToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SearchToolStripMenuItem.Click
         ' InputBox returns "" both for an empty entry and for Cancel, so either opens nothing.
-        Dim frmSearch As String = InputBox("What would you like to search for?", "Search")
+        Dim strSearch As String = InputBox("What would you like to search for?", "Search")
 
-        If frmSearch = "" Then
+        If strSearch = "" Then
             Me.Show() 'Does nothing.
         Else
             ' Escapes the term, so characters such as & # + reach the site's query as typed.
-            frmSearch = Uri.EscapeDataString(frmSearch)
+            strSearch = Uri.EscapeDataString(strSearch)
             If My.Settings.vBrowser = True Then
                 frmBrowser.Show()
-                frmBrowser.webBrowser.Navigate("http://wow.allakhazam.com/search.html?q=" & frmSearch)
+                frmBrowser.webBrowser.Navigate("http://wow.allakhazam.com/search.html?q=" & strSearch)
             Else
-                Process.Start("http://wow.allakhazam.com/search.html?q=" & frmSearch)
+                Process.Start("http://wow.allakhazam.com/search.html?q=" & strSearch)
             End If
         End If
     End Sub
     Private Sub SearchToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SearchToolStripMenuItem1.Click
-        Dim frmSearch As String = InputBox("What would you like to search for?", "Search")
+        Dim strSearch As String = InputBox("What would you like to search for?", "Search")
 
-        If frmSearch = "" Then
+        If strSearch = "" Then
             Me.Show() 'Does nothing.
         Else
-            frmSearch = Uri.EscapeDataString(frmSearch)
+            strSearch = Uri.EscapeDataString(strSearch)
             If My.Settings.vBrowser = True Then
                 frmBrowser.Show()
-                frmBrowser.webBrowser.Navigate("http://www.gotwarcraft.com/search.php?cx=YOUR_SEARCH_ENGINE_ID&cof=FORID%3A11&ie=ISO-8859-1&q=" & frmSearch & "&sa=Search#0")
+                frmBrowser.webBrowser.Navigate("http://www.gotwarcraft.com/search.php?cx=YOUR_SEARCH_ENGINE_ID&cof=FORID%3A11&ie=ISO-8859-1&q=" & strSearch & "&sa=Search#0")
             Else
-                Process.Start("http://www.gotwarcraft.com/search.php?cx=YOUR_SEARCH_ENGINE_ID&cof=FORID%3A11&ie=ISO-8859-1&q=" & frmSearch & "&sa=Search#0")
+                Process.Start("http://www.gotwarcraft.com/search.php?cx=YOUR_SEARCH_ENGINE_ID&cof=FORID%3A11&ie=ISO-8859-1&q=" & strSearch & "&sa=Search#0")
             End If
         End If
     End Sub
     Private Sub SearchToolStripMenuItem3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SearchToolStripMenuItem3.Click
-        Dim frmSearch As String = InputBox("What would you like to search for?", "Search")
+        Dim strSearch As String = InputBox("What would you like to search for?", "Search")
 
-        If frmSearch = "" Then
+        If strSearch = "" Then
             Me.Show() 'Does nothing.
         Else
-            frmSearch = Uri.EscapeDataString(frmSearch)
+            strSearch = Uri.EscapeDataString(strSearch)
             If My.Settings.vBrowser = True Then
                 frmBrowser.Show()
-                frmBrowser.webBrowser.Navigate("http://thottbot.com/?s=" & frmSearch)
+                frmBrowser.webBrowser.Navigate("http://thottbot.com/?s=" & strSearch)
             Else
-                Process.Start("http://thottbot.com/?s=" & frmSearch)
+                Process.Start("http://thottbot.com/?s=" & strSearch)
             End If
         End If
     End Sub
     Private Sub SearchToolStripMenuItem4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SearchToolStripMenuItem4.Click
-        Dim frmSearch As String = InputBox("What would you like to search for?", "Search")
+        Dim strSearch As String = InputBox("What would you like to search for?", "Search")
 
-        If frmSearch = "" Then
+        If strSearch = "" Then
             Me.Show() 'Does nothing.
         Else
-            frmSearch = Uri.EscapeDataString(frmSearch)
+            strSearch = Uri.EscapeDataString(strSearch)
             If My.Settings.vBrowser = True Then
                 frmBrowser.Show()
-                frmBrowser.webBrowser.Navigate("http://www.wowwiki.com/Special:Search?search=" & frmSearch & "&go=1")
+                frmBrowser.webBrowser.Navigate("http://www.wowwiki.com/Special:Search?search=" & strSearch & "&go=1")
             Else
-                Process.Start("http://www.wowwiki.com/Special:Search?search=" & frmSearch & "&go=1")
+                Process.Start("http://www.wowwiki.com/Special:Search?search=" & strSearch & "&go=1")
             End If
         End If
     End Sub
@@ -418,10 +418,10 @@ Partial Friend Class frmMain
     End Sub
 
     ''' <summary>
-    ''' Despite the name, this handles Click and reads Checked as it stands when Click fires. The
-    ''' same applies to the other cxt handlers below.
+    ''' Reads Checked as it stands when Click fires. The same applies to the other cxt handlers
+    ''' below.
     ''' </summary>
-    Private Sub cxtPaths_CheckStateChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cxtPaths.Click
+    Private Sub cxtPaths_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles cxtPaths.Click
         With Me.dgvServer
             If cxtPaths.Checked = True Then
                 .Columns(1).Visible = True
@@ -431,7 +431,7 @@ Partial Friend Class frmMain
         End With
     End Sub
 
-    Private Sub cxtWebsites_CheckStateChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cxtWebsites.Click
+    Private Sub cxtWebsites_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles cxtWebsites.Click
         With Me.dgvServer
             If cxtWebsites.Checked = True Then
                 .Columns(2).Visible = True
@@ -440,7 +440,7 @@ Partial Friend Class frmMain
             End If
         End With
     End Sub
-    Private Sub cxtRatings_CheckStateChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cxtRatings.Click
+    Private Sub cxtRatings_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles cxtRatings.Click
         With Me.dgvServer
             If cxtRatings.Checked = True Then
                 .Columns(4).Visible = True
@@ -449,7 +449,7 @@ Partial Friend Class frmMain
             End If
         End With
     End Sub
-    Private Sub cxtNotes_CheckStateChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cxtNotes.Click
+    Private Sub cxtNotes_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles cxtNotes.Click
         With Me.dgvServer
             If cxtNotes.Checked = True Then
                 .Columns(5).Visible = True
@@ -461,7 +461,7 @@ Partial Friend Class frmMain
     ''' <summary>
     ''' Shows or hides the whole server-lists menu, not a grid column.
     ''' </summary>
-    Private Sub cxtServerLists_CheckStateChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cxtServerLists.Click
+    Private Sub cxtServerLists_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles cxtServerLists.Click
         With Me.mnuServerLists
             If cxtServerLists.Checked = True Then
                 .Visible = True
@@ -470,7 +470,7 @@ Partial Friend Class frmMain
             End If
         End With
     End Sub
-    Private Sub cxtHelpWebsites_CheckStateChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cxtHelpWebsites.Click
+    Private Sub cxtHelpWebsites_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles cxtHelpWebsites.Click
         With Me.mnuHelpWebsites
             If cxtHelpWebsites.Checked = True Then
                 .Visible = True
@@ -517,7 +517,7 @@ Partial Friend Class frmMain
 
     End Sub
 
-    Private Sub cxtPatches_CheckStateChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cxtPatches.Click
+    Private Sub cxtPatches_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles cxtPatches.Click
         With Me.dgvServer
             If cxtPatches.Checked = True Then
                 .Columns(3).Visible = True
@@ -608,9 +608,9 @@ Partial Friend Class frmMain
     End Sub
 
     ''' <summary>
-    ''' Handles cxtPatchMirrors.Click and toggles the patch mirror menu.
+    ''' Toggles the patch mirror menu.
     ''' </summary>
-    Private Sub ShowPatchMirrorsToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cxtPatchMirrors.Click
+    Private Sub cxtPatchMirrors_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cxtPatchMirrors.Click
         With Me.mnuPatchMirrors
             If cxtPatchMirrors.Checked = True Then
                 .Visible = True

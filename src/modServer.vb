@@ -93,14 +93,14 @@ Module modServer
 
 
         'Saves to database
-        Dim ADODatabaseUpdateSQLDelete As String
-        ADODatabaseUpdateSQLDelete = ""
-        ADODatabaseUpdateSQLDelete = ADODatabaseUpdateSQLDelete & "UPDATE `DatagridOptions` "
+        Dim ADODatabaseUpdateSQL As String
+        ADODatabaseUpdateSQL = ""
+        ADODatabaseUpdateSQL = ADODatabaseUpdateSQL & "UPDATE `DatagridOptions` "
         ' There is no WHERE clause, so every DatagridOptions row is updated. The table is expected
         ' to hold a single settings row.
-        ADODatabaseUpdateSQLDelete = ADODatabaseUpdateSQLDelete & "SET `SortColumn` = " & intSorting & ", `SortOrder` = " & intOrderID
+        ADODatabaseUpdateSQL = ADODatabaseUpdateSQL & "SET `SortColumn` = " & intSorting & ", `SortOrder` = " & intOrderID
 
-        ADODataConnection.Execute(ADODatabaseUpdateSQLDelete)
+        ADODataConnection.Execute(ADODatabaseUpdateSQL)
         ADODataConnection.Close()
 
         If intOrderID = 1 Then
@@ -268,13 +268,13 @@ Module modServer
             .Open()
         End With
 
-        Dim ADODatabaseUpdateSQLDelete As String
-        ADODatabaseUpdateSQLDelete = ""
-        ADODatabaseUpdateSQLDelete = ADODatabaseUpdateSQLDelete & "UPDATE `DatagridOptions` "
+        Dim ADODatabaseUpdateSQL As String
+        ADODatabaseUpdateSQL = ""
+        ADODatabaseUpdateSQL = ADODatabaseUpdateSQL & "UPDATE `DatagridOptions` "
         ' There is no WHERE clause, so all six widths are written to every DatagridOptions row.
-        ADODatabaseUpdateSQLDelete = ADODatabaseUpdateSQLDelete & "SET `Column0` = " & WidthColumn0 & ", `Column1` = " & WidthColumn1 & ", `Column2` = " & WidthColumn2 & ", `Column3` = " & WidthColumn3 & ", `Column4` = " & WidthColumn4 & ", `Column5` = " & WidthColumn5
+        ADODatabaseUpdateSQL = ADODatabaseUpdateSQL & "SET `Column0` = " & WidthColumn0 & ", `Column1` = " & WidthColumn1 & ", `Column2` = " & WidthColumn2 & ", `Column3` = " & WidthColumn3 & ", `Column4` = " & WidthColumn4 & ", `Column5` = " & WidthColumn5
 
-        ADODataConnection.Execute(ADODatabaseUpdateSQLDelete)
+        ADODataConnection.Execute(ADODatabaseUpdateSQL)
         ADODataConnection.Close()
     End Sub
 
@@ -350,13 +350,13 @@ Module modServer
             .Open()
         End With
 
-        Dim ADODatabaseUpdateSQLDelete As String
-        ADODatabaseUpdateSQLDelete = ""
-        ADODatabaseUpdateSQLDelete = ADODatabaseUpdateSQLDelete & "UPDATE `WindowSize` "
+        Dim ADODatabaseUpdateSQL As String
+        ADODatabaseUpdateSQL = ""
+        ADODatabaseUpdateSQL = ADODatabaseUpdateSQL & "UPDATE `WindowSize` "
         ' There is no WHERE clause, so every WindowSize row gets the current size.
-        ADODatabaseUpdateSQLDelete = ADODatabaseUpdateSQLDelete & "SET `Width` = " & intWidth & ", `Height` = " & intHeight
+        ADODatabaseUpdateSQL = ADODatabaseUpdateSQL & "SET `Width` = " & intWidth & ", `Height` = " & intHeight
 
-        ADODataConnection.Execute(ADODatabaseUpdateSQLDelete)
+        ADODataConnection.Execute(ADODatabaseUpdateSQL)
         ADODataConnection.Close()
     End Sub
 
