@@ -208,7 +208,6 @@ Partial Friend Class frmMain
         Dim ts = objFile.OpenAsTextStream(1, 0)
         txt = ts.ReadAll
         ts.Close()
-        txt = txt
 
         ' Position of the first CRLF, or 0 if the file has none.
         intEndLocation = InStr(1, txt, vbCrLf, CompareMethod.Binary)
@@ -282,10 +281,8 @@ Partial Friend Class frmMain
         If dgvServer.CurrentRow Is Nothing Then Exit Sub
         dgvServer.CurrentRow.Selected = True
 
-        ' server is never assigned, so it is 0 and the first selected row is used.
-        Dim server As Integer
         ' Column 2 holds the website URL shown in the grid.
-        Dim websiteName As String = dgvServer.SelectedRows(server).Cells(2).Value
+        Dim websiteName As String = dgvServer.SelectedRows(0).Cells(2).Value
 
         If My.Settings.vBrowser = True Then
             frmBrowser.Show()

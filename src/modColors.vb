@@ -79,7 +79,7 @@ Module modColors
         For Each ctr In frmAdd.Controls
 
             If TypeOf ctr Is TextBox Then 'for textboxes
-                DirectCast(ctr, TextBox).ForeColor = Color.Black
+                ctr.ForeColor = Color.Black
             End If
 
         Next ctr
@@ -87,7 +87,7 @@ Module modColors
         For Each ctr In frmEditServer.Controls
 
             If TypeOf ctr Is TextBox Then 'for textboxes
-                DirectCast(ctr, TextBox).ForeColor = Color.Black
+                ctr.ForeColor = Color.Black
             End If
 
         Next ctr
@@ -99,7 +99,7 @@ Module modColors
         For Each ctr In frmAdd.Controls
 
             If TypeOf ctr Is TextBox Then 'for textboxes
-                DirectCast(ctr, TextBox).ForeColor = frmOptions.dlgTxtFore.Color
+                ctr.ForeColor = frmOptions.dlgTxtFore.Color
             End If
 
         Next ctr
@@ -107,7 +107,7 @@ Module modColors
         For Each ctr In frmEditServer.Controls
 
             If TypeOf ctr Is TextBox Then 'for textboxes
-                DirectCast(ctr, TextBox).ForeColor = frmOptions.dlgTxtFore.Color
+                ctr.ForeColor = frmOptions.dlgTxtFore.Color
             End If
 
         Next ctr
@@ -119,7 +119,7 @@ Module modColors
         For Each ctr In frmAdd.Controls
 
             If TypeOf ctr Is TextBox Then 'for textboxes
-                DirectCast(ctr, TextBox).BackColor = Color.White
+                ctr.BackColor = Color.White
             End If
 
         Next ctr
@@ -127,7 +127,7 @@ Module modColors
         For Each ctr In frmEditServer.Controls
 
             If TypeOf ctr Is TextBox Then 'for textboxes
-                DirectCast(ctr, TextBox).BackColor = Color.White
+                ctr.BackColor = Color.White
             End If
 
         Next ctr
@@ -139,7 +139,7 @@ Module modColors
         For Each ctr In frmAdd.Controls
 
             If TypeOf ctr Is TextBox Then 'for textboxes
-                DirectCast(ctr, TextBox).BackColor = frmOptions.dlgTxtBack.Color
+                ctr.BackColor = frmOptions.dlgTxtBack.Color
             End If
 
         Next ctr
@@ -147,7 +147,7 @@ Module modColors
         For Each ctr In frmEditServer.Controls
 
             If TypeOf ctr Is TextBox Then 'for textboxes
-                DirectCast(ctr, TextBox).BackColor = frmOptions.dlgTxtBack.Color
+                ctr.BackColor = frmOptions.dlgTxtBack.Color
             End If
 
         Next ctr
@@ -159,7 +159,7 @@ Module modColors
         For Each ctr In frmEditServer.Controls
 
             If TypeOf ctr Is Button Then
-                DirectCast(ctr, Button).ForeColor = Color.Black
+                ctr.ForeColor = Color.Black
             End If
 
         Next ctr
@@ -167,7 +167,7 @@ Module modColors
         For Each ctr In frmAdd.Controls
 
             If TypeOf ctr Is Button Then
-                DirectCast(ctr, Button).ForeColor = Color.Black
+                ctr.ForeColor = Color.Black
             End If
 
         Next ctr
@@ -175,7 +175,7 @@ Module modColors
         For Each ctr In frmMain.Controls
 
             If TypeOf ctr Is Button Then
-                DirectCast(ctr, Button).ForeColor = Color.Black
+                ctr.ForeColor = Color.Black
             End If
 
         Next ctr
@@ -183,7 +183,7 @@ Module modColors
         For Each ctr In frmOptions.Controls
 
             If TypeOf ctr Is Button Then
-                DirectCast(ctr, Button).ForeColor = Color.Black
+                ctr.ForeColor = Color.Black
             End If
 
         Next ctr
@@ -194,7 +194,7 @@ Module modColors
         For Each ctr In frmOptions.tabColors.Controls
 
             If TypeOf ctr Is Button Then
-                DirectCast(ctr, Button).ForeColor = Color.Black
+                ctr.ForeColor = Color.Black
             End If
 
         Next ctr
@@ -202,7 +202,7 @@ Module modColors
         For Each ctr In frmOptions.gpbSize.Controls
 
             If TypeOf ctr Is Button Then
-                DirectCast(ctr, Button).ForeColor = Color.Black
+                ctr.ForeColor = Color.Black
             End If
 
         Next ctr
@@ -210,7 +210,7 @@ Module modColors
         For Each ctr In frmOptions.gpbRestore.Controls
 
             If TypeOf ctr Is Button Then
-                DirectCast(ctr, Button).ForeColor = Color.Black
+                ctr.ForeColor = Color.Black
             End If
 
         Next ctr
@@ -218,7 +218,7 @@ Module modColors
         For Each ctr In frmOptions.gpbLocations.Controls
 
             If TypeOf ctr Is Button Then
-                DirectCast(ctr, Button).ForeColor = Color.Black
+                ctr.ForeColor = Color.Black
             End If
 
         Next ctr
@@ -226,7 +226,7 @@ Module modColors
         For Each ctr In frmOptions.gpbBackup.Controls
 
             If TypeOf ctr Is Button Then
-                DirectCast(ctr, Button).ForeColor = Color.Black
+                ctr.ForeColor = Color.Black
             End If
 
         Next ctr
@@ -234,7 +234,7 @@ Module modColors
         For Each ctr In frmOptions.gpbDelete.Controls
 
             If TypeOf ctr Is Button Then
-                DirectCast(ctr, Button).ForeColor = Color.Black
+                ctr.ForeColor = Color.Black
             End If
 
         Next ctr
@@ -242,7 +242,7 @@ Module modColors
         For Each ctr In frmOptions.gpbBtnColors.Controls
 
             If TypeOf ctr Is Button Then
-                DirectCast(ctr, Button).ForeColor = Color.Black
+                ctr.ForeColor = Color.Black
             End If
 
         Next ctr
@@ -250,7 +250,7 @@ Module modColors
         For Each ctr In frmOptions.gpbDgvColors.Controls
 
             If TypeOf ctr Is Button Then
-                DirectCast(ctr, Button).ForeColor = Color.Black
+                ctr.ForeColor = Color.Black
             End If
 
         Next ctr
@@ -258,7 +258,7 @@ Module modColors
         For Each ctr In frmOptions.gpbTxtColors.Controls
 
             If TypeOf ctr Is Button Then
-                DirectCast(ctr, Button).ForeColor = Color.Black
+                ctr.ForeColor = Color.Black
             End If
 
         Next ctr
@@ -266,7 +266,7 @@ Module modColors
         For Each ctr In frmOptions.gpbWinColors.Controls
 
             If TypeOf ctr Is Button Then
-                DirectCast(ctr, Button).ForeColor = Color.Black
+                ctr.ForeColor = Color.Black
             End If
 
         Next ctr
@@ -278,7 +278,7 @@ Module modColors
         For Each ctr In frmEditServer.Controls
 
             If TypeOf ctr Is Button Then
-                DirectCast(ctr, Button).BackColor = Color.Gainsboro
+                ctr.BackColor = Color.Gainsboro
             End If
 
         Next ctr
@@ -286,7 +286,7 @@ Module modColors
         For Each ctr In frmAdd.Controls
 
             If TypeOf ctr Is Button Then
-                DirectCast(ctr, Button).BackColor = Color.Gainsboro
+                ctr.BackColor = Color.Gainsboro
             End If
 
         Next ctr
@@ -294,7 +294,7 @@ Module modColors
         For Each ctr In frmMain.Controls
 
             If TypeOf ctr Is Button Then
-                DirectCast(ctr, Button).BackColor = Color.Gainsboro
+                ctr.BackColor = Color.Gainsboro
             End If
 
         Next ctr
@@ -302,7 +302,7 @@ Module modColors
         For Each ctr In frmOptions.Controls
 
             If TypeOf ctr Is Button Then
-                DirectCast(ctr, Button).BackColor = Color.Gainsboro
+                ctr.BackColor = Color.Gainsboro
             End If
 
         Next ctr
@@ -312,7 +312,7 @@ Module modColors
         For Each ctr In frmOptions.tabColors.Controls
 
             If TypeOf ctr Is Button Then
-                DirectCast(ctr, Button).BackColor = Color.Transparent
+                ctr.BackColor = Color.Transparent
             End If
 
         Next ctr
@@ -320,7 +320,7 @@ Module modColors
         For Each ctr In frmOptions.gpbRestore.Controls
 
             If TypeOf ctr Is Button Then
-                DirectCast(ctr, Button).BackColor = Color.Transparent
+                ctr.BackColor = Color.Transparent
             End If
 
         Next ctr
@@ -328,7 +328,7 @@ Module modColors
         For Each ctr In frmOptions.gpbBackup.Controls
 
             If TypeOf ctr Is Button Then
-                DirectCast(ctr, Button).BackColor = Color.Transparent
+                ctr.BackColor = Color.Transparent
             End If
 
         Next ctr
@@ -336,7 +336,7 @@ Module modColors
         For Each ctr In frmOptions.gpbSize.Controls
 
             If TypeOf ctr Is Button Then
-                DirectCast(ctr, Button).BackColor = Color.Transparent
+                ctr.BackColor = Color.Transparent
             End If
 
         Next ctr
@@ -344,7 +344,7 @@ Module modColors
         For Each ctr In frmOptions.gpbDelete.Controls
 
             If TypeOf ctr Is Button Then
-                DirectCast(ctr, Button).BackColor = Color.Transparent
+                ctr.BackColor = Color.Transparent
             End If
 
         Next ctr
@@ -352,7 +352,7 @@ Module modColors
         For Each ctr In frmOptions.gpbLocations.Controls
 
             If TypeOf ctr Is Button Then
-                DirectCast(ctr, Button).BackColor = Color.Transparent
+                ctr.BackColor = Color.Transparent
             End If
 
         Next ctr
@@ -360,7 +360,7 @@ Module modColors
         For Each ctr In frmOptions.gpbBtnColors.Controls
 
             If TypeOf ctr Is Button Then
-                DirectCast(ctr, Button).BackColor = Color.Transparent
+                ctr.BackColor = Color.Transparent
             End If
 
         Next ctr
@@ -368,7 +368,7 @@ Module modColors
         For Each ctr In frmOptions.gpbDgvColors.Controls
 
             If TypeOf ctr Is Button Then
-                DirectCast(ctr, Button).BackColor = Color.Transparent
+                ctr.BackColor = Color.Transparent
             End If
 
         Next ctr
@@ -376,7 +376,7 @@ Module modColors
         For Each ctr In frmOptions.gpbTxtColors.Controls
 
             If TypeOf ctr Is Button Then
-                DirectCast(ctr, Button).BackColor = Color.Transparent
+                ctr.BackColor = Color.Transparent
             End If
 
         Next ctr
@@ -384,7 +384,7 @@ Module modColors
         For Each ctr In frmOptions.gpbWinColors.Controls
 
             If TypeOf ctr Is Button Then
-                DirectCast(ctr, Button).BackColor = Color.Transparent
+                ctr.BackColor = Color.Transparent
             End If
 
         Next ctr
@@ -400,7 +400,7 @@ Module modColors
         For Each ctr In frmEditServer.Controls
 
             If TypeOf ctr Is Button Then
-                DirectCast(ctr, Button).ForeColor = frmOptions.dlgBtnFore.Color
+                ctr.ForeColor = frmOptions.dlgBtnFore.Color
             End If
 
         Next ctr
@@ -408,7 +408,7 @@ Module modColors
         For Each ctr In frmAdd.Controls
 
             If TypeOf ctr Is Button Then
-                DirectCast(ctr, Button).ForeColor = frmOptions.dlgBtnFore.Color
+                ctr.ForeColor = frmOptions.dlgBtnFore.Color
             End If
 
         Next ctr
@@ -416,7 +416,7 @@ Module modColors
         For Each ctr In frmMain.Controls
 
             If TypeOf ctr Is Button Then
-                DirectCast(ctr, Button).ForeColor = frmOptions.dlgBtnFore.Color
+                ctr.ForeColor = frmOptions.dlgBtnFore.Color
             End If
 
         Next ctr
@@ -424,7 +424,7 @@ Module modColors
         For Each ctr In frmOptions.Controls
 
             If TypeOf ctr Is Button Then
-                DirectCast(ctr, Button).ForeColor = frmOptions.dlgBtnFore.Color
+                ctr.ForeColor = frmOptions.dlgBtnFore.Color
             End If
 
         Next ctr
@@ -432,7 +432,7 @@ Module modColors
         For Each ctr In frmOptions.tabColors.Controls
 
             If TypeOf ctr Is Button Then
-                DirectCast(ctr, Button).ForeColor = frmOptions.dlgBtnFore.Color
+                ctr.ForeColor = frmOptions.dlgBtnFore.Color
             End If
 
         Next ctr
@@ -440,7 +440,7 @@ Module modColors
         For Each ctr In frmOptions.gpbSize.Controls
 
             If TypeOf ctr Is Button Then
-                DirectCast(ctr, Button).ForeColor = frmOptions.dlgBtnFore.Color
+                ctr.ForeColor = frmOptions.dlgBtnFore.Color
             End If
 
         Next ctr
@@ -448,7 +448,7 @@ Module modColors
         For Each ctr In frmOptions.gpbLocations.Controls
 
             If TypeOf ctr Is Button Then
-                DirectCast(ctr, Button).ForeColor = frmOptions.dlgBtnFore.Color
+                ctr.ForeColor = frmOptions.dlgBtnFore.Color
             End If
 
         Next ctr
@@ -456,7 +456,7 @@ Module modColors
         For Each ctr In frmOptions.gpbRestore.Controls
 
             If TypeOf ctr Is Button Then
-                DirectCast(ctr, Button).ForeColor = frmOptions.dlgBtnFore.Color
+                ctr.ForeColor = frmOptions.dlgBtnFore.Color
             End If
 
         Next ctr
@@ -464,7 +464,7 @@ Module modColors
         For Each ctr In frmOptions.gpbBackup.Controls
 
             If TypeOf ctr Is Button Then
-                DirectCast(ctr, Button).ForeColor = frmOptions.dlgBtnFore.Color
+                ctr.ForeColor = frmOptions.dlgBtnFore.Color
             End If
 
         Next ctr
@@ -472,7 +472,7 @@ Module modColors
         For Each ctr In frmOptions.gpbDelete.Controls
 
             If TypeOf ctr Is Button Then
-                DirectCast(ctr, Button).ForeColor = frmOptions.dlgBtnFore.Color
+                ctr.ForeColor = frmOptions.dlgBtnFore.Color
             End If
 
         Next ctr
@@ -480,7 +480,7 @@ Module modColors
         For Each ctr In frmOptions.gpbBtnColors.Controls
 
             If TypeOf ctr Is Button Then
-                DirectCast(ctr, Button).ForeColor = frmOptions.dlgBtnFore.Color
+                ctr.ForeColor = frmOptions.dlgBtnFore.Color
             End If
 
         Next ctr
@@ -488,7 +488,7 @@ Module modColors
         For Each ctr In frmOptions.gpbDgvColors.Controls
 
             If TypeOf ctr Is Button Then
-                DirectCast(ctr, Button).ForeColor = frmOptions.dlgBtnFore.Color
+                ctr.ForeColor = frmOptions.dlgBtnFore.Color
             End If
 
         Next ctr
@@ -496,7 +496,7 @@ Module modColors
         For Each ctr In frmOptions.gpbTxtColors.Controls
 
             If TypeOf ctr Is Button Then
-                DirectCast(ctr, Button).ForeColor = frmOptions.dlgBtnFore.Color
+                ctr.ForeColor = frmOptions.dlgBtnFore.Color
             End If
 
         Next ctr
@@ -504,7 +504,7 @@ Module modColors
         For Each ctr In frmOptions.gpbWinColors.Controls
 
             If TypeOf ctr Is Button Then
-                DirectCast(ctr, Button).ForeColor = frmOptions.dlgBtnFore.Color
+                ctr.ForeColor = frmOptions.dlgBtnFore.Color
             End If
 
         Next ctr
@@ -520,7 +520,7 @@ Module modColors
         For Each ctr In frmEditServer.Controls
 
             If TypeOf ctr Is Button Then
-                DirectCast(ctr, Button).BackColor = frmOptions.dlgBtnBack.Color
+                ctr.BackColor = frmOptions.dlgBtnBack.Color
             End If
 
         Next ctr
@@ -528,7 +528,7 @@ Module modColors
         For Each ctr In frmAdd.Controls
 
             If TypeOf ctr Is Button Then
-                DirectCast(ctr, Button).BackColor = frmOptions.dlgBtnBack.Color
+                ctr.BackColor = frmOptions.dlgBtnBack.Color
             End If
 
         Next ctr
@@ -536,7 +536,7 @@ Module modColors
         For Each ctr In frmMain.Controls
 
             If TypeOf ctr Is Button Then
-                DirectCast(ctr, Button).BackColor = frmOptions.dlgBtnBack.Color
+                ctr.BackColor = frmOptions.dlgBtnBack.Color
             End If
 
         Next ctr
@@ -544,7 +544,7 @@ Module modColors
         For Each ctr In frmOptions.Controls
 
             If TypeOf ctr Is Button Then
-                DirectCast(ctr, Button).BackColor = frmOptions.dlgBtnBack.Color
+                ctr.BackColor = frmOptions.dlgBtnBack.Color
             End If
 
         Next ctr
@@ -552,7 +552,7 @@ Module modColors
         For Each ctr In frmOptions.tabColors.Controls
 
             If TypeOf ctr Is Button Then
-                DirectCast(ctr, Button).BackColor = frmOptions.dlgBtnBack.Color
+                ctr.BackColor = frmOptions.dlgBtnBack.Color
             End If
 
         Next ctr
@@ -560,7 +560,7 @@ Module modColors
         For Each ctr In frmOptions.gpbLocations.Controls
 
             If TypeOf ctr Is Button Then
-                DirectCast(ctr, Button).BackColor = frmOptions.dlgBtnBack.Color
+                ctr.BackColor = frmOptions.dlgBtnBack.Color
             End If
 
         Next ctr
@@ -568,7 +568,7 @@ Module modColors
         For Each ctr In frmOptions.gpbRestore.Controls
 
             If TypeOf ctr Is Button Then
-                DirectCast(ctr, Button).BackColor = frmOptions.dlgBtnBack.Color
+                ctr.BackColor = frmOptions.dlgBtnBack.Color
             End If
 
         Next ctr
@@ -576,7 +576,7 @@ Module modColors
         For Each ctr In frmOptions.gpbBackup.Controls
 
             If TypeOf ctr Is Button Then
-                DirectCast(ctr, Button).BackColor = frmOptions.dlgBtnBack.Color
+                ctr.BackColor = frmOptions.dlgBtnBack.Color
             End If
 
         Next ctr
@@ -584,7 +584,7 @@ Module modColors
         For Each ctr In frmOptions.gpbSize.Controls
 
             If TypeOf ctr Is Button Then
-                DirectCast(ctr, Button).BackColor = frmOptions.dlgBtnBack.Color
+                ctr.BackColor = frmOptions.dlgBtnBack.Color
             End If
 
         Next ctr
@@ -592,7 +592,7 @@ Module modColors
         For Each ctr In frmOptions.gpbDelete.Controls
 
             If TypeOf ctr Is Button Then
-                DirectCast(ctr, Button).BackColor = frmOptions.dlgBtnBack.Color
+                ctr.BackColor = frmOptions.dlgBtnBack.Color
             End If
 
         Next ctr
@@ -600,7 +600,7 @@ Module modColors
         For Each ctr In frmOptions.gpbBtnColors.Controls
 
             If TypeOf ctr Is Button Then
-                DirectCast(ctr, Button).BackColor = frmOptions.dlgBtnBack.Color
+                ctr.BackColor = frmOptions.dlgBtnBack.Color
             End If
 
         Next ctr
@@ -608,7 +608,7 @@ Module modColors
         For Each ctr In frmOptions.gpbDgvColors.Controls
 
             If TypeOf ctr Is Button Then
-                DirectCast(ctr, Button).BackColor = frmOptions.dlgBtnBack.Color
+                ctr.BackColor = frmOptions.dlgBtnBack.Color
             End If
 
         Next ctr
@@ -616,7 +616,7 @@ Module modColors
         For Each ctr In frmOptions.gpbTxtColors.Controls
 
             If TypeOf ctr Is Button Then
-                DirectCast(ctr, Button).BackColor = frmOptions.dlgBtnBack.Color
+                ctr.BackColor = frmOptions.dlgBtnBack.Color
             End If
 
         Next ctr
@@ -624,7 +624,7 @@ Module modColors
         For Each ctr In frmOptions.gpbWinColors.Controls
 
             If TypeOf ctr Is Button Then
-                DirectCast(ctr, Button).BackColor = frmOptions.dlgBtnBack.Color
+                ctr.BackColor = frmOptions.dlgBtnBack.Color
             End If
 
         Next ctr
@@ -785,13 +785,13 @@ Module modColors
                 For Each ctr In frmAdd.Controls
 
                     If TypeOf ctr Is TextBox Then 'for textboxes
-                        DirectCast(ctr, TextBox).ForeColor = txtFr 'for textboxes
-                        DirectCast(ctr, TextBox).BackColor = txtBk
+                        ctr.ForeColor = txtFr 'for textboxes
+                        ctr.BackColor = txtBk
                     End If
 
                     If TypeOf ctr Is Button Then
-                        DirectCast(ctr, Button).ForeColor = btnFr
-                        DirectCast(ctr, Button).BackColor = btnBk
+                        ctr.ForeColor = btnFr
+                        ctr.BackColor = btnBk
                     End If
 
                 Next ctr
@@ -799,13 +799,13 @@ Module modColors
                 For Each ctr In frmEditServer.Controls
 
                     If TypeOf ctr Is TextBox Then 'for textboxes
-                        DirectCast(ctr, TextBox).ForeColor = txtFr 'for textboxes
-                        DirectCast(ctr, TextBox).BackColor = txtBk
+                        ctr.ForeColor = txtFr 'for textboxes
+                        ctr.BackColor = txtBk
                     End If
 
                     If TypeOf ctr Is Button Then
-                        DirectCast(ctr, Button).ForeColor = btnFr
-                        DirectCast(ctr, Button).BackColor = btnBk
+                        ctr.ForeColor = btnFr
+                        ctr.BackColor = btnBk
                     End If
 
                 Next ctr
@@ -819,8 +819,8 @@ Module modColors
                     End If
 
                     If TypeOf ctr Is Button Then
-                        DirectCast(ctr, Button).ForeColor = btnFr
-                        DirectCast(ctr, Button).BackColor = btnBk
+                        ctr.ForeColor = btnFr
+                        ctr.BackColor = btnBk
                     End If
 
                 Next ctr
@@ -828,8 +828,8 @@ Module modColors
                 For Each ctr In frmOptions.Controls
 
                     If TypeOf ctr Is Button Then
-                        DirectCast(ctr, Button).ForeColor = btnFr
-                        DirectCast(ctr, Button).BackColor = btnBk
+                        ctr.ForeColor = btnFr
+                        ctr.BackColor = btnBk
                     End If
 
                 Next ctr
@@ -839,8 +839,8 @@ Module modColors
                 For Each ctr In frmOptions.tabColors.Controls
 
                     If TypeOf ctr Is Button Then
-                        DirectCast(ctr, Button).ForeColor = btnFr
-                        DirectCast(ctr, Button).BackColor = btnBkTab
+                        ctr.ForeColor = btnFr
+                        ctr.BackColor = btnBkTab
                     End If
 
                 Next ctr
@@ -848,8 +848,8 @@ Module modColors
                 For Each ctr In frmOptions.gpbSize.Controls
 
                     If TypeOf ctr Is Button Then
-                        DirectCast(ctr, Button).ForeColor = btnFr
-                        DirectCast(ctr, Button).BackColor = btnBkTab
+                        ctr.ForeColor = btnFr
+                        ctr.BackColor = btnBkTab
                     End If
 
                 Next ctr
@@ -857,8 +857,8 @@ Module modColors
                 For Each ctr In frmOptions.gpbRestore.Controls
 
                     If TypeOf ctr Is Button Then
-                        DirectCast(ctr, Button).ForeColor = btnFr
-                        DirectCast(ctr, Button).BackColor = btnBkTab
+                        ctr.ForeColor = btnFr
+                        ctr.BackColor = btnBkTab
                     End If
 
                 Next ctr
@@ -866,8 +866,8 @@ Module modColors
                 For Each ctr In frmOptions.gpbLocations.Controls
 
                     If TypeOf ctr Is Button Then
-                        DirectCast(ctr, Button).ForeColor = btnFr
-                        DirectCast(ctr, Button).BackColor = btnBkTab
+                        ctr.ForeColor = btnFr
+                        ctr.BackColor = btnBkTab
                     End If
 
                 Next ctr
@@ -875,8 +875,8 @@ Module modColors
                 For Each ctr In frmOptions.gpbBackup.Controls
 
                     If TypeOf ctr Is Button Then
-                        DirectCast(ctr, Button).ForeColor = btnFr
-                        DirectCast(ctr, Button).BackColor = btnBkTab
+                        ctr.ForeColor = btnFr
+                        ctr.BackColor = btnBkTab
                     End If
 
                 Next ctr
@@ -884,8 +884,8 @@ Module modColors
                 For Each ctr In frmOptions.gpbDelete.Controls
 
                     If TypeOf ctr Is Button Then
-                        DirectCast(ctr, Button).ForeColor = btnFr
-                        DirectCast(ctr, Button).BackColor = btnBkTab
+                        ctr.ForeColor = btnFr
+                        ctr.BackColor = btnBkTab
                     End If
 
                 Next ctr
@@ -893,8 +893,8 @@ Module modColors
                 For Each ctr In frmOptions.gpbBtnColors.Controls
 
                     If TypeOf ctr Is Button Then
-                        DirectCast(ctr, Button).ForeColor = btnFr
-                        DirectCast(ctr, Button).BackColor = btnBkTab
+                        ctr.ForeColor = btnFr
+                        ctr.BackColor = btnBkTab
                     End If
 
                 Next ctr
@@ -902,8 +902,8 @@ Module modColors
                 For Each ctr In frmOptions.gpbDgvColors.Controls
 
                     If TypeOf ctr Is Button Then
-                        DirectCast(ctr, Button).ForeColor = btnFr
-                        DirectCast(ctr, Button).BackColor = btnBkTab
+                        ctr.ForeColor = btnFr
+                        ctr.BackColor = btnBkTab
                     End If
 
                 Next ctr
@@ -911,8 +911,8 @@ Module modColors
                 For Each ctr In frmOptions.gpbTxtColors.Controls
 
                     If TypeOf ctr Is Button Then
-                        DirectCast(ctr, Button).ForeColor = btnFr
-                        DirectCast(ctr, Button).BackColor = btnBkTab
+                        ctr.ForeColor = btnFr
+                        ctr.BackColor = btnBkTab
                     End If
 
                 Next ctr
@@ -920,8 +920,8 @@ Module modColors
                 For Each ctr In frmOptions.gpbWinColors.Controls
 
                     If TypeOf ctr Is Button Then
-                        DirectCast(ctr, Button).ForeColor = btnFr
-                        DirectCast(ctr, Button).BackColor = btnBkTab
+                        ctr.ForeColor = btnFr
+                        ctr.BackColor = btnBkTab
                     End If
 
                 Next ctr

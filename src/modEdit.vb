@@ -12,16 +12,8 @@ Module modEdit
     ''' </summary>
     Sub sEdit_dgvServer()
         Dim ADODataConnection As ADODB.Connection
-        Dim intDatagridRow As Integer
-        Dim ADORecordset As ADODB.Recordset
         Dim ADODataConnect As String
-        Dim strOriginalName, strOriginalIP As String
 
-        ' intDatagridRow is never assigned, so it is 0 and this reads the first selected row.
-        strOriginalName = frmMain.dgvServer.SelectedRows(intDatagridRow).Cells(0).Value
-        strOriginalIP = frmMain.dgvServer.SelectedRows(intDatagridRow).Cells(1).Value
-        Dim strOriginalWebsite As String = frmMain.dgvServer.SelectedRows(intDatagridRow).Cells(2).Value
-        Dim strOriginalRating As String = frmMain.dgvServer.SelectedRows(intDatagridRow).Cells(3).Value
         ADODataConnect = _
             "Provider=Microsoft.Jet.OLEDB.4.0;" & _
             "Data Source=" & Application.StartupPath & "\WoWServer.mdb;" & _
@@ -33,21 +25,11 @@ Module modEdit
             .Open()
         End With
 
-        ADORecordset = New ADODB.Recordset
-        ADORecordset.ActiveConnection = ADODataConnection
-
-        With ADORecordset
-            .CursorLocation = 3
-            .CursorType = 2
-            .LockType = 3
-        End With
-
         ' The delete must run before the add. The delete matches the row's values, so adding first
         ' and then deleting would also remove the new row whenever nothing was changed.
         Call sDelete()
         Call sAdd()
 
-        ADORecordset = Nothing
         ADODataConnection.Close()
     End Sub
 #End Region
@@ -58,11 +40,10 @@ Module modEdit
         'This routine removes a record from the datatable and ADO recordset.
         '###############################################################################
 
-        Dim intDatagridRow As Integer
         ' Selecting the current row makes SelectedRows(0) the row that has focus, even if nothing
         ' was selected by the user.
         frmMain.dgvServer.CurrentRow.Selected = True
-        Dim strOriginalName As String = frmMain.dgvServer.SelectedRows(intDatagridRow).Cells(0).Value
+        Dim strOriginalName As String = frmMain.dgvServer.SelectedRows(0).Cells(0).Value
 
         Dim ADODataConnection As ADODB.Connection
         Dim ADODataConnect As String
@@ -96,7 +77,7 @@ Module modEdit
         Dim ADOCommand As New ADODB.Command
         ADOCommand.ActiveConnection = ADODataConnection
         ADOCommand.CommandText = ADODatabaseUpdateSQLDelete
-        With frmMain.dgvServer.SelectedRows(intDatagridRow)
+        With frmMain.dgvServer.SelectedRows(0)
             ADOCommand.Execute(, New Object() {.Cells(1).Value, .Cells(2).Value, .Cells(3).Value, .Cells(4).Value, .Cells(5).Value})
         End With
 
@@ -108,7 +89,6 @@ Module modEdit
 #Region "Server Adding Code"
     Private Sub sAdd()
         Dim ADODataConnection As ADODB.Connection
-        Dim ADORecord As ADODB.Record = New ADODB.Record
         Dim ADODataConnect As String
 
         Dim strName = frmEditServer.txtName.Text
@@ -126,11 +106,6 @@ Module modEdit
             .ConnectionString = ADODataConnect
             .Open()
         End With
-
-        strName = frmEditServer.txtName.Text
-        strIP = frmEditServer.txtIP.Text
-        strWebsite = frmEditServer.txtWebsite.Text
-        strRating = frmEditServer.txtRating.Text
 
         'The line below contains the SQL statement which will do the database update
         Dim ADODatabaseUpdateSQLADD As String

@@ -412,7 +412,6 @@ Module modServer
             readfile = AFile.OpenAsTextStream(IOMode.ForReading)
             strOverAll = readfile.ReadAll
             readfile.Close()
-            strOverAll = strOverAll
 
             Dim intEndLocation As Integer
 
@@ -490,10 +489,9 @@ FileError:
             strVersionLocation = ADORecordPatch.Fields("WoWPathInfo").Value
 
             On Error GoTo PatchFileError
-            strFinal = strVersionLocation.ToString
             ' GetVersionInfo throws FileNotFoundException for a missing file, which appears here
             ' as error 53.
-            strFinal = FileVersionInfo.GetVersionInfo(strFinal).FileVersion
+            strFinal = FileVersionInfo.GetVersionInfo(strVersionLocation).FileVersion
             strFinal = Replace(strFinal, ", ", ".")
             Debug.Print(strFinal)
             frmMain.txtCurrentPatch.Text = strFinal

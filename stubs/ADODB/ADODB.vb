@@ -137,10 +137,4 @@ Namespace ADODB
         End Sub
     End Class
 
-    ''' <summary>
-    ''' Created by modEdit and not used further.
-    ''' </summary>
-    Public Class Record
-    End Class
-
 End Namespace
