@@ -204,8 +204,8 @@ Partial Friend Class frmMain
         Dim rep As String
 
         Dim objFile = fso.GetFile(strPath)
-        ' 1 = ForReading, 0 = ASCII (TristateFalse) in the FileSystemObject TextStream API.
-        Dim ts = objFile.OpenAsTextStream(1, 0)
+        ' Format 0 is ASCII (TristateFalse) in the FileSystemObject TextStream API.
+        Dim ts = objFile.OpenAsTextStream(IWshRuntimeLibrary.IOMode.ForReading, 0)
         txt = ts.ReadAll
         ts.Close()
 
@@ -216,8 +216,8 @@ Partial Friend Class frmMain
         ' Only the first occurrence from REALM_START on, the value on the first line, is replaced.
         txt = Mid(txt, 1, 14) & Replace(txt, rep, strServer, REALM_START, 1)
 
-        ' 2 = ForWriting, which truncates the file before the whole modified text is written back.
-        ts = objFile.OpenAsTextStream(2, 0)
+        ' ForWriting truncates the file before the whole modified text is written back.
+        ts = objFile.OpenAsTextStream(IWshRuntimeLibrary.IOMode.ForWriting, 0)
 
         ts.Write(txt)
         ts.Close()

@@ -139,9 +139,9 @@ Module modServer
         ADORecordSet.ActiveConnection = ADODataConnection
 
         With ADORecordSet
-            .CursorLocation = 3
-            .CursorType = 2
-            .LockType = 3
+            .CursorLocation = ADODB.CursorLocationEnum.adUseClient
+            .CursorType = ADODB.CursorTypeEnum.adOpenDynamic
+            .LockType = ADODB.LockTypeEnum.adLockOptimistic
         End With
 
         ADOQuery = ""
@@ -216,9 +216,9 @@ Module modServer
         ADORecordSet.ActiveConnection = ADODataConnection
 
         With ADORecordSet
-            .CursorLocation = 3
-            .CursorType = 2
-            .LockType = 3
+            .CursorLocation = ADODB.CursorLocationEnum.adUseClient
+            .CursorType = ADODB.CursorTypeEnum.adOpenDynamic
+            .LockType = ADODB.LockTypeEnum.adLockOptimistic
         End With
 
         ADOQuery = ""
@@ -305,9 +305,9 @@ Module modServer
         ADORecordSet.ActiveConnection = ADODataConnection
 
         With ADORecordSet
-            .CursorLocation = 3
-            .CursorType = 2
-            .LockType = 3
+            .CursorLocation = ADODB.CursorLocationEnum.adUseClient
+            .CursorType = ADODB.CursorTypeEnum.adOpenDynamic
+            .LockType = ADODB.LockTypeEnum.adLockOptimistic
         End With
 
         ADOQuery = ""
@@ -384,9 +384,9 @@ Module modServer
         ADORecordPath.ActiveConnection = ADODataConnection
 
         With ADORecordPath
-            .CursorLocation = 3
-            .CursorType = 2
-            .LockType = 3
+            .CursorLocation = ADODB.CursorLocationEnum.adUseClient
+            .CursorType = ADODB.CursorTypeEnum.adOpenDynamic
+            .LockType = ADODB.LockTypeEnum.adLockOptimistic
         End With
 
         ADOQuery = ""
@@ -470,9 +470,9 @@ FileError:
         ADORecordPatch.ActiveConnection = ADODataConnection
 
         With ADORecordPatch
-            .CursorLocation = 3
-            .CursorType = 2
-            .LockType = 3
+            .CursorLocation = ADODB.CursorLocationEnum.adUseClient
+            .CursorType = ADODB.CursorTypeEnum.adOpenDynamic
+            .LockType = ADODB.LockTypeEnum.adLockOptimistic
         End With
 
         ADOQuery = ""
