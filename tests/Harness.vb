@@ -69,7 +69,7 @@ Module Harness
         answers.Clear()
         unanswered = Nothing
         Switchex.My.MySettings.Default.Reset()
-        ' The timer's check at start is a job of its own; the other tests run without it.
+        ' The timer's check at start has a test of its own; the other tests run without it.
         Switchex.My.MySettings.Default.vUpdates = False
         For Each name In {"WoWServer.mdb", "WoWServer.bak", "version.txt"}
             File.Delete(Path.Combine(Folder, name))

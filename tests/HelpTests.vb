@@ -1,7 +1,7 @@
 Imports System.IO
 
 ''' <summary>
-''' Jobs 11 and 14: the Help menu and the website links. Mono's browser control shows no page, so
+''' The Help menu and the website links. Mono's browser control shows no page, so
 ''' a link is seen to open in the built-in browser window.
 ''' </summary>
 Module HelpTests

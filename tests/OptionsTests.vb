@@ -1,7 +1,7 @@
 Imports System.IO
 
 ''' <summary>
-''' Jobs 10 and 13: the Options dialog. Sorting goes through File > Options as a dialog; the other
+''' The Options dialog. Sorting goes through File > Options as a dialog; the other
 ''' buttons are pressed with Options open beside the main window, and answer their own dialogs.
 ''' </summary>
 Module OptionsTests

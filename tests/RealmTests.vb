@@ -1,7 +1,7 @@
 Imports System.IO
 
 ''' <summary>
-''' Jobs 5, 6 and 8: Set Server, Open WoW, and the current realm and patch at the bottom.
+''' Set Server, Open WoW, and the current realm and patch at the bottom.
 ''' </summary>
 Module RealmTests
     Private ReadOnly Realmlist As String = Path.Combine(Game, "realmlist.wtf")

@@ -1,5 +1,5 @@
 ''' <summary>
-''' Jobs 2 to 4, 9, 12 and 15: the server list's own buttons and menus.
+''' The server list's own buttons and menus.
 ''' </summary>
 Module ServerListTests
 

@@ -1,7 +1,7 @@
 Imports System.IO
 
 ''' <summary>
-''' Job 1: the program's own start, and the update check that follows it.
+''' The program's own start, and the update check that follows it.
 ''' </summary>
 Module StartTests
 
