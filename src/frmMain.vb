@@ -111,6 +111,7 @@ Partial Class frmMain
     ''' not be renumbered.
     ''' </summary>
     Private Const HH_DISPLAY_TOPIC As Integer = &H0
+    Private Const HH_HELP_CONTEXT As Integer = &HF
     Private Const HH_CLOSE_ALL As Integer = &H12
     Private blnLoaded As Boolean
     Private blnUpdatesButton As Boolean
